@@ -1,0 +1,57 @@
+Partial Class frm30624_Pro
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbc30624_Pro As System.Windows.Forms.TabControl
+    Friend WithEvents CAN_Command_Set As System.Windows.Forms.TabPage
+    Friend WithEvents History As System.Windows.Forms.TabPage
+    Friend WithEvents pnlGetMotorParam As System.Windows.Forms.Panel
+    Friend WithEvents pnlSetMotorParam As System.Windows.Forms.Panel
+    Friend WithEvents pnlSetMotorParamEx As System.Windows.Forms.Panel
+    Friend WithEvents grpSetMotorParamEx As System.Windows.Forms.GroupBox
+    Friend WithEvents Scripting As System.Windows.Forms.TabPage
+    Friend WithEvents grpGetMotorParamEx As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbRunCurrentHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRunCurrent As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbHoldCurrentHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbHoldCurrent As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents btnSetMotorParamEx As System.Windows.Forms.Button
+    Friend WithEvents lnkSetMotorParamExHelp As System.Windows.Forms.LinkLabel
+    Friend WithEvents grpRunCurrent As System.Windows.Forms.GroupBox
+    Friend WithEvents grpHoldCurrent As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lblHoldCurrentHex As System.Windows.Forms.Label
+    Friend WithEvents lblHoldCurrent As System.Windows.Forms.Label
+    Friend WithEvents lblRunCurrentHex As System.Windows.Forms.Label
+    Friend WithEvents lblRunCurrent As System.Windows.Forms.Label
+    Friend WithEvents btnGetMotorParamEx As System.Windows.Forms.Button
+    Friend WithEvents lnkGetMotorParamExHelp As System.Windows.Forms.LinkLabel
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DocumentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Datasheets_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AMIS30521_DS_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AMIS30522_DS_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FeatureSheets_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EvaluationKit_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ApplicationNotes_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetSPISpeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlpMotorParamEx As System.Windows.Forms.ToolTip
+    Friend WithEvents lstCANHistory As ListBox
+    Friend WithEvents tlpHistory As ToolTip
+    Friend WithEvents PrintDialog1 As PrintDialog
+    Friend WithEvents PrintDocument1 As Printing.PrintDocument
+End Class

@@ -1,0 +1,57 @@
+Partial Class frm30624_Pro
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtScript As System.Windows.Forms.TextBox
+    Friend WithEvents btnScriptRun As System.Windows.Forms.Button
+    Friend WithEvents btnScriptStop As System.Windows.Forms.Button
+    Friend WithEvents lnkScriptingHelp As System.Windows.Forms.LinkLabel
+    Friend WithEvents cmsScripting As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmsScriptingOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsScriptingSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmsScriptingCopy1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsScriptingCopy As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmsScriptingPrint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlpWR As System.Windows.Forms.ToolTip
+    Friend WithEvents tlpSR1 As System.Windows.Forms.ToolTip
+    Friend WithEvents tlpSR2 As System.Windows.Forms.ToolTip
+    Friend WithEvents tlpMSP As System.Windows.Forms.ToolTip
+    Friend WithEvents tlpMaster As System.Windows.Forms.ToolTip
+    Friend WithEvents tlpScripting As System.Windows.Forms.ToolTip
+    Friend WithEvents HowDoIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FAQToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Schematics_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AMIS3052xMotherboard_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AMIS3052xDaughterboard_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents grpVmin As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbVminHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbVmin As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents grpVmax As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbVmaxHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbVmax As System.Windows.Forms.ComboBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents grpPWMF As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbPWMFHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbPWMF As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents grpEMC As System.Windows.Forms.GroupBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents grpPWMJ As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbPWMJHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbPWMJ As System.Windows.Forms.ComboBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents cmbEMCHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbEMC As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents grpAcc As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbAccHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAcc As System.Windows.Forms.ComboBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents grpStepMode As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbStepModeHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbStepMode As System.Windows.Forms.ComboBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+End Class

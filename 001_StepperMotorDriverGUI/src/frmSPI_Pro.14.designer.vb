@@ -1,0 +1,64 @@
+Partial Class frmSPI_Pro
+    Inherits System.Windows.Forms.Form
+    Implements Interfaces.IHost
+
+    Friend WithEvents grpWRSet As System.Windows.Forms.GroupBox
+    Friend WithEvents grpWDEn As System.Windows.Forms.GroupBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents cmbWDEnHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbWDEn As System.Windows.Forms.ComboBox
+    Friend WithEvents grpWDT As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbWDTHex As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbWDT As System.Windows.Forms.ComboBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents grpShortTimLimit As System.Windows.Forms.GroupBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents cmbShortTimLimit As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbShortTimLimitHex As System.Windows.Forms.ComboBox
+    Friend WithEvents btnWRSet As System.Windows.Forms.Button
+    Friend WithEvents lnkWRSetHelp As System.Windows.Forms.LinkLabel
+    Friend WithEvents pnlWRRead As System.Windows.Forms.Panel
+    Friend WithEvents grpWRRead As System.Windows.Forms.GroupBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents lblWRRead As System.Windows.Forms.Label
+    Friend WithEvents lblShortTimLimitText As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents lblWDT As System.Windows.Forms.Label
+    Friend WithEvents lblWDEnHex As System.Windows.Forms.Label
+    Friend WithEvents lblWDEn As System.Windows.Forms.Label
+    Friend WithEvents lblShortTimLimitHex As System.Windows.Forms.Label
+    Friend WithEvents lblShortTimLimit As System.Windows.Forms.Label
+    Friend WithEvents lblWDTHex As System.Windows.Forms.Label
+    Friend WithEvents btnWRRead As System.Windows.Forms.Button
+    Friend WithEvents lnkWRReadHelp As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblTR As System.Windows.Forms.Label
+    Friend WithEvents lblShortX As System.Windows.Forms.Label
+    Friend WithEvents lblCPFail2 As System.Windows.Forms.Label
+    Friend WithEvents lblShortY As System.Windows.Forms.Label
+    Friend WithEvents tmrSR2ReadOut As System.Windows.Forms.Timer
+    Friend WithEvents PreDriver As System.Windows.Forms.TabPage
+    Friend WithEvents pnlPDRV0 As System.Windows.Forms.Panel
+    Friend WithEvents pnlPDRV0Set As System.Windows.Forms.Panel
+    Friend WithEvents grpPDRV0Set As System.Windows.Forms.GroupBox
+    Friend WithEvents grpPDRV0 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents cmbTOP_ION1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents cmbTOP_ION1_Lsb_Hex As System.Windows.Forms.ComboBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents cmbTOP_ION1_Lsb As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTOP_ION1_Msb_Hex As System.Windows.Forms.ComboBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents cmbTOP_ION1_Msb As System.Windows.Forms.ComboBox
+    Friend WithEvents btnSetPDRV0 As System.Windows.Forms.Button
+    Friend WithEvents lnkSetPDRV0Help As System.Windows.Forms.LinkLabel
+    Friend WithEvents pnlPDRV0Read As System.Windows.Forms.Panel
+    Friend WithEvents grpPDRV0Read As System.Windows.Forms.GroupBox
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+End Class

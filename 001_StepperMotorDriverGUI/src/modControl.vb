@@ -1,0 +1,709 @@
+Option Explicit On
+
+Imports System
+Imports System.IO
+Imports System.Runtime.InteropServices
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports System.IO.Ports
+Imports System.text
+''' <summary>
+''' Shared helpers for file, print and clipboard actions on list boxes and text boxes. mintPrintLine
+''' and PrintFont are module-level state, so only one print job may use them at a time.
+''' </summary>
+Module modControl
+
+  ''' <summary>
+  ''' Each Print routine resets this to 0 before PrintDocument.Print(). The PrintPage routines
+  ''' advance it, so it carries the position from one page call to the next.
+  ''' </summary>
+  Private mintPrintLine As Integer 'Line number from which printing should start
+  ''' <summary>
+  ''' The Print routines create this font. The PrintPage routines draw with it, so they must not run
+  ''' before one of those has set it.
+  ''' </summary>
+  Private PrintFont As Font
+
+  'Variable that keeps the program path variable.
+  Private strUserDataFolder As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\EvlaNix\Stepper Motor Driver GUI\"
+  ''' <summary>
+  ''' Returns the loaded file name, or "" when the dialog or the confirmation is cancelled or
+  ''' loading fails. The confirmation comes after a file is chosen, so cancelling at either step
+  ''' leaves the list unchanged.
+  ''' </summary>
+  Public Function LoadListbox(ByVal Listbox As ListBox, ByVal strDialogTitle As String, ByVal strDialogDefaultExt As String, ByVal strDialogFilter As String, _
+                                               ByVal strDirectory As String, ByVal strListboxDescription As String) As String
+    'Declare OpenFileDialog
+    Dim OpenFileDialog As New OpenFileDialog
+    'Set the title of the dialog box
+    OpenFileDialog.Title = strDialogTitle
+    OpenFileDialog.DefaultExt = strDialogDefaultExt
+    OpenFileDialog.Filter = strDialogFilter
+    OpenFileDialog.FileName = ""
+    'Set the initial directory to the Docs folder and not to My Documentsfolder
+    If Not My.Computer.FileSystem.DirectoryExists(strUserDataFolder & strDirectory) Then
+      ' Falls back to My Documents when the data subfolder is missing; loading never creates it.
+      ' strDirectory is appended straight after the trailing backslash of strUserDataFolder, so it
+      ' should not begin with a separator.
+      OpenFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+    Else
+      OpenFileDialog.InitialDirectory = strUserDataFolder & strDirectory
+    End If
+
+    Try
+      Dim strFileName As String
+      'Show the dialog box
+      If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If MessageBox.Show("When loading the " & strListboxDescription & " the current " & strListboxDescription & " will be cleared." & vbCrLf & _
+                           "Press OK to continue (current " & strListboxDescription & " will be lost). Press Cancel to cancel this action.", "Load " _
+                           & strListboxDescription & "?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Cancel Then
+          Return ""
+        End If
+        'Set strFileName to the file loaded
+        strFileName = OpenFileDialog.FileName
+        ' Calls the two-argument overload. An exception it throws lands in the Catch below, and
+        ' the function then returns "".
+        LoadListbox(Listbox, strFileName)
+        Return strFileName
+      End If
+    Catch ex As Exception
+      Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", System.Reflection.MethodInfo.GetCurrentMethod.Name & " Error")
+    End Try
+    Return ""
+  End Function
+
+  ''' <summary>
+  ''' Replaces the list contents with one item per line of the file. The list is cleared before
+  ''' reading and this overload has no Try, so a read failure leaves a partly filled list and the
+  ''' exception goes to the caller.
+  ''' </summary>
+  Public Sub LoadListbox(ByVal listbox As ListBox, ByVal strFileName As String)
+    'Clear the Listbox
+    listbox.Items.Clear()
+
+    'Read the content of the loaded file and copy it into the listbox.
+    Using myStreamReader As StreamReader = New StreamReader(strFileName)
+      ' An empty file leaves the list empty.
+      Do While myStreamReader.EndOfStream = False
+        listbox.Items.Add(myStreamReader.ReadLine())
+      Loop
+    End Using
+  End Sub
+
+  ''' <summary>
+  ''' Saves every item, one per line, whether or not any are selected. If creating the folder fails,
+  ''' the error is shown and the dialog still opens.
+  ''' </summary>
+  Public Sub SaveListbox(ByVal Listbox As ListBox, ByVal strDialogTitle As String, ByVal strDialogDefaultExt As String, _
+                         ByVal strDialogFilter As String, ByVal strDirectory As String)
+    'Declare a SaveFileDialog
+    Dim SaveFileDialog As New SaveFileDialog
+    'Set the title of the dialog box
+    SaveFileDialog.Title = strDialogTitle
+    SaveFileDialog.DefaultExt = strDialogDefaultExt
+    SaveFileDialog.Filter = strDialogFilter
+    SaveFileDialog.RestoreDirectory = True
+    'Set the initial directory to the Docs folder and not the My Documents folder
+    If Not My.Computer.FileSystem.DirectoryExists(strUserDataFolder & strDirectory) Then
+      Try
+        ' CreateDirectory also creates any missing parent folders.
+        My.Computer.FileSystem.CreateDirectory(strUserDataFolder & strDirectory)
+      Catch ex As Exception
+        Dim ErrorMsg As String = ex.Message
+        Dim ErrorSource As String = ex.Source
+        Dim ErrorStackTrace As String = ex.StackTrace
+        Call ShowError(ErrorMsg, ErrorSource, ErrorStackTrace, "This error was cased during creation of the directory " & _
+                       strDirectory & ". Create manually a directory " & strDirectory & " and try again.", System.Reflection.MethodInfo.GetCurrentMethod.Name & " Error")
+      End Try
+    End If
+    SaveFileDialog.InitialDirectory = strUserDataFolder & strDirectory
+    Try
+      Dim strFileName As String
+      Dim intIndex As Integer
+      'Show the dialog box
+      If SaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+        strFileName = SaveFileDialog.FileName
+        'Copy the content of the indicated Listbox into the selected file
+        Using myStreamWriter As New StreamWriter(SaveFileDialog.FileName)
+          For intIndex = 0 To Listbox.Items.Count - 1
+            ' WriteLine writes each item's ToString text. The StreamWriter overwrites an existing
+            ' file rather than appending.
+            myStreamWriter.WriteLine(Listbox.Items.Item(intIndex))
+          Next
+        End Using
+        SaveFileDialog.Dispose()
+      End If
+    Catch ex As Exception
+      Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", System.Reflection.MethodInfo.GetCurrentMethod.Name & " Error")
+    End Try
+  End Sub
+
+  ''' <summary>
+  ''' Two-box form for files in the SEND:/RECEIVED: layout that SaveTextbox writes. Passing
+  ''' blnWarningMsg as False skips the confirmation. Returns the file name, or "" on cancel or
+  ''' error.
+  ''' </summary>
+  Public Function LoadTextbox(ByVal Textbox1 As TextBox, ByVal Textbox2 As TextBox, ByVal strDialogTitle As String, ByVal strDialogDefaultExt As String, ByVal strDialogFilter As String, _
+                              ByVal strDirectory As String, ByVal strTextboxDescription As String, ByVal blnWarningMsg As Boolean) As String
+    'Declare OpenFileDialog
+    Dim OpenFileDialog As New OpenFileDialog
+    'Set the title of the dialog box
+    OpenFileDialog.Title = strDialogTitle
+    OpenFileDialog.DefaultExt = strDialogDefaultExt
+    OpenFileDialog.Filter = strDialogFilter
+    OpenFileDialog.FileName = ""
+    OpenFileDialog.RestoreDirectory = True
+    'Set the initial directory
+    If Not My.Computer.FileSystem.DirectoryExists(strUserDataFolder & strDirectory) Then
+      OpenFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+    Else
+      OpenFileDialog.InitialDirectory = strUserDataFolder & strDirectory
+    End If
+
+    Try
+      Dim strFileName As String
+      'Show the dialog box
+      If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If blnWarningMsg Then
+          'Show warning message
+          If MessageBox.Show("When loading the " & strTextboxDescription & " the current " & strTextboxDescription & " will be cleared. " & _
+                             "Press OK to continue (current " & strTextboxDescription & " will be lost). Press Cancel to cancel this action.", "Load " _
+                             & strTextboxDescription & "?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Cancel Then
+            Return ""
+          End If
+        End If
+        'Set strFileName to the file loaded
+        strFileName = OpenFileDialog.FileName
+        LoadTextbox(Textbox1, Textbox2, strFileName)
+        Return strFileName
+      End If
+    Catch ex As Exception
+      Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "LoadTextbox Error")
+    End Try
+    Return ""
+  End Function
+
+  ''' <summary>
+  ''' Reads a master file. Blank lines and lines starting with # are skipped everywhere, so blank
+  ''' lines inside the sent text are not restored. The first other line must be exactly "SEND:";
+  ''' otherwise an error message is shown and both boxes stay cleared. Lines after it go to
+  ''' Textbox1, each followed by vbCrLf.
+  ''' </summary>
+  Public Sub LoadTextbox(ByVal Textbox1 As TextBox, ByVal Textbox2 As TextBox, ByVal strFileName As String)
+    'Load the content of the loaded Sender into textbox.
+    Dim line As String
+    Dim FirstLineRead As Boolean = False
+    Dim SendSection As Boolean = False
+    Textbox1.Clear()
+    Textbox2.Clear()
+    Try
+      'Read the content of the loaded file and copy it into the textboxes.
+      Using myStreamReader As StreamReader = New StreamReader(strFileName)
+        'Check if the first line equals "SEND:".
+        Do While myStreamReader.EndOfStream = False
+          line = myStreamReader.ReadLine()
+          'Only do something if the line is not empty and not starting with a #
+          If Not Left(line, 1) = "#" And Not line = "" Then
+            ' The markers are compared exactly, so extra spaces or a different letter case make
+            ' them unrecognised.
+            If Not FirstLineRead And Not line = "SEND:" Then
+              MessageBox.Show("First line that doesn't start with '#' should be ""SEND:""!" & vbCrLf & "Master file could not be read.", "Incorrect Master file.", MessageBoxButtons.OK, MessageBoxIcon.Error)
+              Exit Sub
+            Else
+              FirstLineRead = True
+            End If
+            If Not SendSection And Not line = "RECEIVED:" And Not line = "SEND:" Then
+              Textbox1.Text = Textbox1.Text & line & vbCrLf
+            Else
+              ' The "SEND:" line itself is not copied. "RECEIVED:" ends the read, so nothing after
+              ' it is loaded.
+              If line = "RECEIVED:" Then Exit Sub
+            End If
+          End If
+        Loop
+      End Using
+    Catch ex As Exception
+      Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "LoadTextBox Error")
+    End Try
+  End Sub
+
+  ''' <summary>
+  ''' Writes two # comment lines, then "SEND:", Textbox1, "RECEIVED:" and Textbox2. A failed folder
+  ''' creation aborts and returns "".
+  ''' </summary>
+  Public Function SaveTextbox(ByVal Textbox1 As TextBox, ByVal Textbox2 As TextBox, ByVal strDialogTitle As String, ByVal strDialogDefaultExt As String, ByVal strDialogFilter As String, ByVal strDirectory As String) As String
+    'Declare a SaveFileDialog
+    Dim SaveFileDialog As New SaveFileDialog
+    'Set the title of the dialog box
+    SaveFileDialog.Title = strDialogTitle
+    SaveFileDialog.DefaultExt = strDialogDefaultExt
+    SaveFileDialog.Filter = strDialogFilter
+    SaveFileDialog.RestoreDirectory = True
+    'Set the initial directory to the Docs folder and not the My Documents folder
+    If Not My.Computer.FileSystem.DirectoryExists(strUserDataFolder & strDirectory) Then
+      Try
+        My.Computer.FileSystem.CreateDirectory(strUserDataFolder & strDirectory)
+      Catch ex As Exception
+        Dim ErrorMsg As String = ex.Message
+        Dim ErrorSource As String = ex.Source
+        Dim ErrorStackTrace As String = ex.StackTrace
+        Call ShowError(ErrorMsg, ErrorSource, ErrorStackTrace, "This error was cased during creation of the directory " & _
+                       strDirectory & ". Create manually a directory " & strDirectory & " and try again.", "SaveTextbox Error")
+        Return ""
+      End Try
+    End If
+    SaveFileDialog.InitialDirectory = strUserDataFolder & strDirectory
+    Try
+      Dim strFileName As String
+      'Show the dialog box
+      If SaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+        'Copy the content of the indicated (Send and reply) Textbox into the selected file
+        strFileName = SaveFileDialog.FileName
+        Using myStreamWriter As New StreamWriter(SaveFileDialog.FileName)
+          ' WriteLine plus vbCrLf leaves a blank line after each header line. The loader skips
+          ' blank and # lines, so both are ignored on load. CStr formats the time by the current
+          ' culture.
+          myStreamWriter.WriteLine("#This Master data was saved on " & CStr(My.Computer.Clock.LocalTime) & "." & vbCrLf)
+          myStreamWriter.WriteLine("#Comment can be added by adding # at the beginning of the line." & vbCrLf)
+          myStreamWriter.WriteLine("SEND:")
+          ' The extra vbCrLf puts a blank line before "RECEIVED:", which the loader also skips.
+          myStreamWriter.WriteLine(Textbox1.Text & vbCrLf)
+          myStreamWriter.WriteLine("RECEIVED:")
+          myStreamWriter.WriteLine(Textbox2.Text)
+        End Using
+        Return strFileName
+      End If
+    Catch ex As Exception
+      Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "SaveTextbox Error")
+    End Try
+    Return ""
+  End Function
+  ''' <summary>
+  ''' One-box form that loads the whole file as-is into Textbox. Returns the file name, or "" on
+  ''' cancel or error.
+  ''' </summary>
+  Public Function LoadTextbox(ByVal Textbox As TextBox, ByVal strDialogTitle As String, ByVal strDialogDefaultExt As String, ByVal strDialogFilter As String, _
+                              ByVal strDirectory As String, ByVal strTextboxDescription As String, ByVal blnWarningMsg As Boolean) As String
+    'Declare OpenFileDialog
+    Dim OpenFileDialog As New OpenFileDialog
+    'Set the title of the dialog box
+    OpenFileDialog.Title = strDialogTitle
+    OpenFileDialog.DefaultExt = strDialogDefaultExt
+    OpenFileDialog.Filter = strDialogFilter
+    OpenFileDialog.FileName = ""
+    OpenFileDialog.RestoreDirectory = True
+    'Set the initial directory
+    If Not My.Computer.FileSystem.DirectoryExists(strUserDataFolder & strDirectory) Then
+      OpenFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+    Else
+      OpenFileDialog.InitialDirectory = strUserDataFolder & strDirectory
+    End If
+
+    Try
+      Dim strFileName As String
+      'Show the dialog box
+      If OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If blnWarningMsg Then
+          'Show warning message
+          If MessageBox.Show("When loading the " & strTextboxDescription & " the current " & strTextboxDescription & " will be cleared. " & _
+                             "Press OK to continue (current " & strTextboxDescription & " will be lost). Press Cancel to cancel this action.", "Load " _
+                             & strTextboxDescription & "?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Cancel Then
+            Return ""
+          End If
+        End If
+        'Set strFileName to the file loaded
+        strFileName = OpenFileDialog.FileName
+        LoadTextbox(Textbox, strFileName)
+        Return strFileName
+      End If
+    Catch ex As Exception
+      Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "LoadTextbox Error")
+    End Try
+    Return ""
+  End Function
+
+  ''' <summary>
+  ''' ReadToEnd keeps the file's line endings. The box is cleared first, so it stays empty if
+  ''' reading fails.
+  ''' </summary>
+  Public Sub LoadTextbox(ByVal Textbox As TextBox, ByVal strFileName As String)
+    'Load the content of the loaded Sender into textbox.
+    Dim strTextboxContent As String
+    Textbox.Clear()
+    Try
+      'Read the content of the loaded file and copy it into the textbox.
+      Using myStreamReader As StreamReader = New StreamReader(strFileName)
+        strTextboxContent = myStreamReader.ReadToEnd()
+      End Using
+      Textbox.Text = strTextboxContent
+    Catch ex As Exception
+      Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "LoadTextBox Error")
+    End Try
+  End Sub
+
+  ''' <summary>
+  ''' Writes Textbox.Text followed by one line ending. A failed folder creation aborts and returns
+  ''' "".
+  ''' </summary>
+  Public Function SaveTextbox(ByVal Textbox As TextBox, ByVal strDialogTitle As String, ByVal strDialogDefaultExt As String, ByVal strDialogFilter As String, ByVal strDirectory As String) As String
+    'Declare a SaveFileDialog
+    Dim SaveFileDialog As New SaveFileDialog
+    'Set the title of the dialog box
+    SaveFileDialog.Title = strDialogTitle
+    SaveFileDialog.DefaultExt = strDialogDefaultExt
+    SaveFileDialog.Filter = strDialogFilter
+    SaveFileDialog.RestoreDirectory = True
+    'Set the initial directory to the Docs folder and not the My Documents folder
+    If Not My.Computer.FileSystem.DirectoryExists(strUserDataFolder & strDirectory) Then
+      Try
+        My.Computer.FileSystem.CreateDirectory(strUserDataFolder & strDirectory)
+      Catch ex As Exception
+        Dim ErrorMsg As String = ex.Message
+        Dim ErrorSource As String = ex.Source
+        Dim ErrorStackTrace As String = ex.StackTrace
+        Call ShowError(ErrorMsg, ErrorSource, ErrorStackTrace, "This error was cased during creation of the directory " & _
+                       strDirectory & ". Create manually a directory " & strDirectory & " and try again.", "SaveTextbox Error")
+        Return ""
+      End Try
+    End If
+    SaveFileDialog.InitialDirectory = strUserDataFolder & strDirectory
+    Try
+      Dim strFileName As String
+      'Show the dialog box
+      If SaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+        'Copy the content of the Textbox into the selected file.
+        strFileName = SaveFileDialog.FileName
+        Using myStreamWriter As New StreamWriter(SaveFileDialog.FileName)
+          myStreamWriter.WriteLine(Textbox.Text)
+        End Using
+        Return strFileName
+      End If
+    Catch ex As Exception
+      Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "SaveTextbox Error")
+    End Try
+    Return ""
+  End Function
+  ''' <summary>
+  ''' Prepares and starts printing a list. PrintPageListbox draws the pages and reads the PrintRange
+  ''' of the PrintDialog it is given, so it must receive this same dialog.
+  ''' </summary>
+  Public Sub PrintListbox(ByVal PrintDialog As PrintDialog, ByVal PrintDocument As PrintDocument, ByVal Listbox As Listbox, ByVal strDocName As String)
+    Try
+      'Only allow the 'Selection' print range when items are selected.
+      If Listbox.SelectedItems.Count = 0 Then
+        ' Without a selection the Selection range would print nothing, so it is disabled.
+        PrintDialog.AllowSelection = False
+      Else
+        PrintDialog.AllowSelection = True
+      End If
+      'Show the print dialog box
+      If PrintDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        'Set the printer properties.
+        PrintDocument.DocumentName = strDocName
+        ' PrintPageListbox uses these settings' PrintRange to choose between all items and the
+        ' selected ones.
+        PrintDocument.PrinterSettings = PrintDialog.PrinterSettings
+
+        'Create the font to be used when printing the text
+        PrintFont = New Font("Arial", 10, FontStyle.Regular)
+
+        'Set the text line number at zero
+        mintPrintLine = 0
+
+        'Start printing the document
+        PrintDocument.Print()
+      End If
+    Catch ex As Exception
+      ShowError(ex.Message, ex.Source, ex.StackTrace, "", System.Reflection.MethodInfo.GetCurrentMethod().Name & " Error")
+    End Try
+  End Sub
+  ''' <summary>
+  ''' Draws one page of the list, one line every 15 units down from the top margin. mintPrintLine
+  ''' counts the items already printed, and HasMorePages stays true while items remain. Ranges other
+  ''' than AllPages and Selection draw nothing. In the Selection range mintPrintLine indexes
+  ''' SelectedItems, so selected items print one after another without the gaps between them.
+  ''' </summary>
+  Public Sub PrintPageListbox(ByVal Printdialog As PrintDialog, ByVal Listbox As ListBox, ByVal e As PrintPageEventArgs)
+    Dim shortLinesPerPage As Short = 0
+    Dim shortVerticalPosition As Short = 0
+    Dim intPageEndLine As Integer
+
+    Try
+      ' MarginBounds is in hundredths of an inch, so a height of 900 gives 60 lines per page.
+      ' Storing the Double result in a Short rounds it: 1000 / 15 = 66.67 becomes 67.
+      shortLinesPerPage = e.MarginBounds.Height / 15
+
+      'Set the last line of the page.
+      intPageEndLine = mintPrintLine + shortLinesPerPage
+
+      If Printdialog.PrinterSettings.PrintRange = PrintRange.AllPages Then
+        'Loop from current text line to page end line
+        Do While mintPrintLine < intPageEndLine
+          'Check if there are more pages.
+          If mintPrintLine = Listbox.Items.Count Then Exit Do
+          'Write text line to temporary graphics page
+          e.Graphics.DrawString(Listbox.Items(mintPrintLine), PrintFont, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + (15 * shortVerticalPosition))
+          'Print to next text line
+          mintPrintLine = mintPrintLine + 1
+          'Go 15 pixels down
+          shortVerticalPosition = shortVerticalPosition + 1
+        Loop
+        'Determine whether more pages should be printed
+        If mintPrintLine < Listbox.Items.Count Then
+          ' Requests another PrintPage call, which continues from mintPrintLine.
+          e.HasMorePages = True
+        Else
+          e.HasMorePages = False
+        End If
+      ElseIf Printdialog.PrinterSettings.PrintRange = PrintRange.Selection Then
+        'Loop from current text line to page end line
+        Do While mintPrintLine < intPageEndLine
+          'Check if there are more pages.
+          If mintPrintLine = Listbox.SelectedItems.Count Then Exit Do
+          'Write text line to temporary graphics page
+          e.Graphics.DrawString(Listbox.SelectedItems(mintPrintLine), PrintFont, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + (15 * shortVerticalPosition))
+          'Print to next text line
+          mintPrintLine = mintPrintLine + 1
+          'Go 15 pixels down
+          shortVerticalPosition = shortVerticalPosition + 1
+        Loop
+        'Determine whether more pages should be printed
+        If mintPrintLine < Listbox.SelectedItems.Count Then
+          e.HasMorePages = True
+        Else
+          e.HasMorePages = False
+        End If
+      End If
+
+    Catch ex As Exception
+      ShowError(ex.Message, ex.Source, ex.StackTrace, "", System.Reflection.MethodInfo.GetCurrentMethod().Name & " Error")
+    End Try
+  End Sub
+
+  ''' <summary>
+  ''' Two-box print. Selection is disabled because PrintPageTextbox for two boxes draws only in the
+  ''' AllPages range.
+  ''' </summary>
+  Public Sub PrintTextbox(ByVal PrintDialog As PrintDialog, ByVal PrintDocument As PrintDocument, ByVal Textbox1 As Textbox, ByVal Textbox2 As Textbox, ByVal strDocName As String)
+    Try
+      'Only allow the 'All pages' print range.
+      PrintDialog.AllowSelection = False
+      'Show the print dialog box
+      If PrintDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        'Set the printer properties.
+        PrintDocument.DocumentName = strDocName
+        PrintDocument.PrinterSettings = PrintDialog.PrinterSettings
+
+        'Create the font to be used when printing the text
+        PrintFont = New Font("Arial", 10, FontStyle.Regular)
+
+        'Set the text line number at zero
+        mintPrintLine = 0
+
+        'Start printing the document
+        PrintDocument.Print()
+      End If
+    Catch ex As Exception
+      ShowError(ex.Message, ex.Source, ex.StackTrace, "", System.Reflection.MethodInfo.GetCurrentMethod().Name & " Error")
+    End Try
+  End Sub
+  ''' <summary>
+  ''' Draws a header, both boxes and their labels as one string from the top margin. HasMorePages is
+  ''' never set here, so it keeps its default of False and only one page is printed.
+  ''' </summary>
+  Public Sub PrintPageTextbox(ByVal Printdialog As PrintDialog, ByVal Textbox1 As Textbox, ByVal Textbox2 As Textbox, ByVal e As PrintPageEventArgs)
+
+    Dim shortLinesPerPage As Short = 0
+    Dim shortVerticalPosition As Short = 0
+    Dim strText As String
+    Dim intPageEndLine As Integer
+
+    shortLinesPerPage = e.MarginBounds.Height / 15
+
+    'Set the last line of the page.
+    intPageEndLine = mintPrintLine + shortLinesPerPage
+
+    Try
+      shortLinesPerPage = e.MarginBounds.Height / 15
+
+      'Set the last line of the page.
+      intPageEndLine = mintPrintLine + shortLinesPerPage
+
+      If Printdialog.PrinterSettings.PrintRange = PrintRange.AllPages Then
+        ' The time is taken when the page is drawn, not when the file was saved.
+        strText = "Master data printed on " & CStr(My.Computer.Clock.LocalTime) & vbCrLf & vbCrLf
+        strText = strText & "SEND:" & vbCrLf & Textbox1.Text & vbCrLf & vbCrLf
+        strText = strText & "RECEIVE:" & vbCrLf & Textbox2.Text
+        'Write text line to temporary graphics page
+        e.Graphics.DrawString(strText, PrintFont, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top)
+      End If
+
+    Catch ex As Exception
+      ShowError(ex.Message, ex.Source, ex.StackTrace, "", System.Reflection.MethodInfo.GetCurrentMethod().Name & " Error")
+    End Try
+  End Sub
+  ''' <summary>
+  ''' One-box print that offers the Selection range only when some text is selected.
+  ''' </summary>
+  Public Sub PrintTextbox(ByVal PrintDialog As PrintDialog, ByVal PrintDocument As PrintDocument, ByVal Textbox As Textbox, ByVal strDocName As String)
+    Try
+      'Only allow the 'Selection' print range when text is selected.
+      If Textbox.SelectionLength = 0 Then
+        PrintDialog.AllowSelection = False
+      Else
+        PrintDialog.AllowSelection = True
+      End If
+
+      'Show the print dialog box
+      If PrintDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        'Set the printer properties.
+        PrintDocument.DocumentName = strDocName
+        PrintDocument.PrinterSettings = PrintDialog.PrinterSettings
+
+        'Create the font to be used when printing the text
+        PrintFont = New Font("Arial", 10, FontStyle.Regular)
+
+        'Set the text line number at zero
+        mintPrintLine = 0
+
+        'Start printing the document
+        PrintDocument.Print()
+      End If
+    Catch ex As Exception
+      ShowError(ex.Message, ex.Source, ex.StackTrace, "", System.Reflection.MethodInfo.GetCurrentMethod().Name & " Error")
+    End Try
+  End Sub
+  ''' <summary>
+  ''' Draws one page of the box text, or of its selected text, split at carriage returns.
+  ''' mintPrintLine counts the lines already printed.
+  ''' </summary>
+  Public Sub PrintPageTextbox(ByVal Printdialog As PrintDialog, ByVal Textbox As TextBox, ByVal e As PrintPageEventArgs)
+
+    Dim shortLinesPerPage As Short = 0
+    Dim shortVerticalPosition As Short = 0
+    Dim strLine() As String
+    Dim intPageEndLine As Integer
+
+    ' Same arithmetic as PrintPageListbox: a margin height of 900 gives 60 lines.
+    shortLinesPerPage = e.MarginBounds.Height / 15
+
+    'Set the last line of the page.
+    intPageEndLine = mintPrintLine + shortLinesPerPage
+
+    Try
+      'Calculated number of lines on one page.
+      shortLinesPerPage = e.MarginBounds.Height / 15
+
+      'Set the last line of the page.
+      intPageEndLine = mintPrintLine + shortLinesPerPage
+
+      If Printdialog.PrinterSettings.PrintRange = PrintRange.AllPages Then
+        'Create string line that contains each line of the Textbox.Text string.
+        strLine = Textbox.Text.Split(vbCr)
+
+        'Loop from current text line to page end line
+        Do While mintPrintLine < intPageEndLine
+          'Check if there are more pages.
+          If mintPrintLine = strLine.Length Then Exit Do
+          'Write text line to temporary graphics page
+          e.Graphics.DrawString(strLine(mintPrintLine), PrintFont, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + (15 * shortVerticalPosition))
+          'Print to next text line
+          mintPrintLine = mintPrintLine + 1
+          'Go 15 pixels down
+          shortVerticalPosition = shortVerticalPosition + 1
+        Loop
+        'Determine whether more pages should be printed
+        If mintPrintLine < strLine.Length Then
+          e.HasMorePages = True
+        Else
+          e.HasMorePages = False
+        End If
+      ElseIf Printdialog.PrinterSettings.PrintRange = PrintRange.Selection Then
+        'Create string line that contains each line of the selected text.
+        strLine = Textbox.SelectedText.Split(vbCr)
+        'Loop from current text line to page end line
+        Do While mintPrintLine < intPageEndLine
+          'Check if there are more pages.
+          If mintPrintLine = strLine.Length Then Exit Do
+          'Write text line to temporary graphics page
+          e.Graphics.DrawString(strLine(mintPrintLine), PrintFont, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + (15 * shortVerticalPosition))
+          'Print to next text line
+          mintPrintLine = mintPrintLine + 1
+          'Go 15 pixels down
+          shortVerticalPosition = shortVerticalPosition + 1
+        Loop
+        'Determine whether more pages should be printed
+        If mintPrintLine < strLine.Length Then
+          e.HasMorePages = True
+        Else
+          e.HasMorePages = False
+        End If
+      End If
+    Catch ex As Exception
+      ShowError(ex.Message, ex.Source, ex.StackTrace, "", System.Reflection.MethodInfo.GetCurrentMethod().Name & " Error")
+    End Try
+  End Sub
+
+  ''' <summary>
+  ''' Copies the selected items, or every item when none is selected, each followed by a line
+  ''' ending. With an empty list strSelection stays Nothing; Clipboard.SetText then raises an error,
+  ''' which the Catch reports.
+  ''' </summary>
+  Public Sub CopyListbox(ByVal Listbox As Listbox)
+    Dim strSelection As String = Nothing
+    Dim intIndex As Integer
+    Try
+      'Copy the selection of the Listbox to the Windows Clipboard.
+      If Listbox.SelectedItems.count <> 0 Then
+        For intIndex = 0 To Listbox.SelectedItems.count - 1
+          strSelection = strSelection & Listbox.SelectedItems(intIndex) & vbNewLine
+        Next
+      Else
+        For intIndex = 0 To Listbox.Items.count - 1
+          strSelection = strSelection & Listbox.Items(intIndex) & vbNewLine
+        Next
+      End If
+      ' Clipboard calls need an STA thread. Any exception they raise is reported by the Catch.
+      Clipboard.Clear()
+      Clipboard.SetText(strSelection)
+    Catch ex As Exception
+      ShowError(ex.Message, ex.Source, ex.StackTrace, "Content could not be copied to the clipboard.", System.Reflection.MethodInfo.GetCurrentMethod().Name & " Error")
+    End Try
+  End Sub
+  ''' <summary>
+  ''' Copies the selected text, or all text when nothing is selected. Joining Nothing with &amp;
+  ''' yields the other string. An empty box gives an empty string, which Clipboard.SetText rejects,
+  ''' so the error dialog appears.
+  ''' </summary>
+  Public Sub CopyTextbox(ByVal Textbox As Textbox)
+    'Copy the content of the Textbox to the Windows Clipboard.
+    Dim strSelection As String = Nothing
+    Try
+      If Textbox.SelectionLength <> 0 Then
+        strSelection = strSelection & Textbox.SelectedText
+      Else
+        strSelection = strSelection & Textbox.Text
+      End If
+      Clipboard.Clear()
+      Clipboard.SetText(strSelection)
+    Catch ex As Exception
+      ShowError(ex.Message, ex.Source, ex.StackTrace, "Content could not be copied to the clipboard.", System.Reflection.MethodInfo.GetCurrentMethod().Name & " Error")
+    End Try
+  End Sub
+
+  Public Sub CopyTextbox(ByVal Textbox1 As Textbox, ByVal Textbox2 As Textbox)
+    'Copy the content of the Textbox to the Windows Clipboard.
+    Dim strSelection As String = Nothing
+    Try
+      ' Uses the same SEND:/RECEIVED: markers as the saved master file, but without its comment
+      ' lines.
+      strSelection = "SEND:" & vbCrLf & Textbox1.Text & vbCrLf
+      strSelection = strSelection & "RECEIVED:" & vbCrLf & Textbox2.Text
+      Clipboard.Clear()
+      Clipboard.SetText(strSelection)
+    Catch ex As Exception
+      ShowError(ex.Message, ex.Source, ex.StackTrace, "Content could not be copied to the clipboard.", "CopyListbox Error")
+    End Try
+  End Sub
+
+End Module
