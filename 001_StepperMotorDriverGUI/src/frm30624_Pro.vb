@@ -5,7 +5,6 @@ Imports Interfaces
 Imports System.Threading
 Imports System.Runtime.InteropServices.Marshal
 Imports System.ComponentModel
-Imports Interop.AmisEcuSimMKIILib
 
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
@@ -123,7 +122,6 @@ Partial Public Class frm30624_Pro
 
 #Region " HOST Implementation "
     'strings to hold scripting:
-    Private ScriptSource As String
 
     ''' <summary>
     ''' This field is Nothing until something assigns it, and any member call on it before then

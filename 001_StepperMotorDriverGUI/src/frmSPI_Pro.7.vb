@@ -760,6 +760,7 @@ Partial Public Class frmSPI_Pro
 
     Public Function AMIS305xx_SetMotorParamEx(ByVal bytRunCurrent As Byte, ByVal bytHoldCurrent As Byte, ByVal bytPWMF As Byte, ByVal bytPWMJ As Byte, ByVal bytEMC As Byte, ByVal bytVmin As Byte, ByVal bytVmax As Byte, ByVal bytAcc As Byte, ByVal bytStepMode As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetMotorParamEx
         Dim bytResult As Byte = modCANCommands.SetMotorParamEx(bytRunCurrent, bytHoldCurrent, bytPWMF, bytPWMJ, bytEMC, bytVmin, bytVmax, bytAcc, bytStepMode)
+        Return bytResult
     End Function
 
     Public ReadOnly Property AMIS305xx_GetMotorParamEx() As Byte() Implements Interfaces.IHost.AMIS305xx_GetMotorParamEx
@@ -782,10 +783,12 @@ Partial Public Class frmSPI_Pro
 
     Public Function AMIS305xx_SetPosAbs(ByVal intTarPos As Integer) As Byte Implements Interfaces.IHost.AMIS305xx_SetPosAbs
         Dim bytResult As Byte = modCANCommands.SetPosAbs(intTarPos)
+        Return bytResult
     End Function
 
     Public Function AMIS305xx_SetStallParam(ByVal bytAbsThr As Byte, ByVal bytDelThr As Byte, ByVal bytStallCount As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetStallParam
         Dim bytResult As Byte = modCANCommands.SetStallParam(bytAbsThr, bytDelThr, bytStallCount)
+        Return bytResult
     End Function
 
     Public ReadOnly Property AMIS305xx_GetStallParam() As Byte() Implements Interfaces.IHost.AMIS305xx_GetStallParam
@@ -796,18 +799,22 @@ Partial Public Class frmSPI_Pro
 
     Public Function AMIS305xx_SoftStop() As Byte Implements Interfaces.IHost.AMIS305xx_SoftStop
         Dim bytResult As Byte = modCANCommands.SoftStop()
+        Return bytResult
     End Function
 
     Public Function AMIS305xx_HardStop() As Byte Implements Interfaces.IHost.AMIS305xx_HardStop
         Dim bytResult As Byte = modCANCommands.HardStop()
+        Return bytResult
     End Function
 
     Public Function AMIS305xx_ContinuousMotion() As Byte Implements Interfaces.IHost.AMIS305xx_ContinuousMotion
         Dim bytResult As Byte = modCANCommands.ContinuousMotion()
+        Return bytResult
     End Function
 
     Public Function AMIS305xx_ResetPosition() As Byte Implements Interfaces.IHost.AMIS305xx_ResetPosition
         Dim bytResult As Byte = modCANCommands.ResetPosition()
+        Return bytResult
     End Function
 
     Public Function EcuSimMkII_SelectChannel(ByVal bytChannel As Byte, ByVal bytChannelMode As Byte, ByVal bytListener As Byte) As Byte Implements Interfaces.IHost.EcuSimMkII_SelectChannel
@@ -873,6 +880,51 @@ Partial Public Class frmSPI_Pro
 
     Public Function I2C_SetPosition(ByVal bytAddress As Byte, ByVal intPosition As Integer) As Byte Implements Interfaces.IHost.I2C_SetPosition
         Return modI2CLINCommands.I2CSetPosition(bytAddress, intPosition)
+    End Function
+
+    Public Function I2C_SetStallParam(ByVal bytAddress As Byte, ByVal bytIrun As Byte, ByVal bytIhold As Byte, ByVal bytVmax As Byte, _
+    ByVal bytVmin As Byte, ByVal bytMinSamples As Byte, ByVal bytShaft As Byte, ByVal bytAcc As Byte, ByVal bytAbsThr As Byte, _
+    ByVal bytDelThr As Byte, ByVal bytFS2StallEn As Byte, ByVal bytAccShape As Byte, ByVal bytStepMode As Byte, ByVal bytDC100En As Byte, _
+    ByVal bytPWMJen As Byte) As Byte Implements Interfaces.IHost.I2C_SetStallParam
+        Return modI2CLINCommands.I2CSetStallParam(bytAddress, bytIrun, bytIhold, bytVmax, bytVmin, bytMinSamples, bytShaft, bytAcc, _
+                                bytAbsThr, bytDelThr, bytFS2StallEn, bytAccShape, bytStepMode, bytDC100En, bytPWMJen)
+    End Function
+
+    Public Function I2C_ResetPosition(ByVal bytAddress As Byte) As Byte Implements Interfaces.IHost.I2C_ResetPosition
+        Return modI2CLINCommands.I2CResetPosition(bytAddress)
+    End Function
+
+    Public Function LIN_SetMotorParam(ByVal bytAddress As Byte, ByVal bytIrun As Byte, ByVal bytIhold As Byte, ByVal bytVmax As Byte, _
+    ByVal bytVmin As Byte, ByVal intSecPos As Integer, ByVal bytShaft As Byte, ByVal bytAcc As Byte, _
+    ByVal bytPWMFreq As Byte, ByVal bytAccShape As Byte, ByVal bytStepMode As Byte, ByVal bytPWMJEn As Byte) As Byte Implements Interfaces.IHost.LIN_SetMotorParam
+        Return modI2CLINCommands.LINSetMotorParam(bytAddress, bytIrun, bytIhold, bytVmax, bytVmin, intSecPos, _
+                                bytShaft, bytAcc, bytPWMFreq, bytAccShape, bytStepMode, bytPWMJEn)
+    End Function
+
+    Public Function LIN_GetFullStatus1(ByVal bytAddress As Byte) As Byte() Implements Interfaces.IHost.LIN_GetFullStatus1
+        Return modI2CLINCommands.LINGetFullStatus1(bytAddress)
+    End Function
+
+    Public Function LIN_SetPosition(ByVal bytAddress As Byte, ByVal intPosition As Integer) As Byte Implements Interfaces.IHost.LIN_SetPosition
+        Return modI2CLINCommands.LINSetPosition(bytAddress, intPosition)
+    End Function
+
+    Public Function LIN_SetStallParam(ByVal bytAddress As Byte, ByVal bytIrun As Byte, ByVal bytIhold As Byte, ByVal bytVmax As Byte, _
+    ByVal bytVmin As Byte, ByVal bytMinSamples As Byte, ByVal bytShaft As Byte, ByVal bytAcc As Byte, ByVal bytAbsThr As Byte, _
+    ByVal bytDelThr As Byte, ByVal bytFS2StallEn As Byte, ByVal bytAccShape As Byte, ByVal bytStepMode As Byte, ByVal bytDC100En As Byte, _
+    ByVal bytPWMJen As Byte) As Byte Implements Interfaces.IHost.LIN_SetStallParam
+        Return modI2CLINCommands.LINSetStallParam(bytAddress, bytIrun, bytIhold, bytVmax, bytVmin, bytMinSamples, bytShaft, bytAcc, _
+                                bytAbsThr, bytDelThr, bytFS2StallEn, bytAccShape, bytStepMode, bytDC100En, bytPWMJen)
+    End Function
+
+    Public Function LIN_AssignID(ByVal bytAddress As Byte, ByVal bytDynID1 As Byte, ByVal bytROMP1 As Byte, ByVal bytDynID2 As Byte, _
+    ByVal bytROMP2 As Byte, ByVal bytDynID3 As Byte, ByVal bytROMP3 As Byte, ByVal bytDynID4 As Byte, _
+    ByVal bytROMP4 As Byte) As Byte Implements Interfaces.IHost.LIN_AssignID
+        Return modI2CLINCommands.LINAssignID(bytAddress, bytDynID1, bytROMP1, bytDynID2, bytROMP2, bytDynID3, bytROMP3, bytDynID4, bytROMP4)
+    End Function
+
+    Public Function LIN_ResetPosition(ByVal bytAddress As Byte) As Byte Implements Interfaces.IHost.LIN_ResetPosition
+        Return modI2CLINCommands.LINResetPosition(bytAddress)
     End Function
 
 #End Region

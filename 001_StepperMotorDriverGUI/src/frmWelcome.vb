@@ -54,7 +54,7 @@ Public Class frmWelcome
 
         '   Check for GUI update
         If CheckUpdate() = True Then
-            If frmUpdate.ShowDialog() = DialogResult.OK Then
+            If frmNewVersion.ShowDialog() = DialogResult.OK Then
                 frmSPI_Pro.OpenWebsite(strUpdateLink)
             End If
         End If

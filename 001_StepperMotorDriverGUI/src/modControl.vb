@@ -706,4 +706,25 @@ Module modControl
     End Try
   End Sub
 
+  ''' <summary>
+  ''' Adds one line to a history list, with the time in front when blnTimeStamp is set, and
+  ''' scrolls the list so that the new line shows.
+  ''' </summary>
+  Public Sub AddHistory(ByVal Listbox As ListBox, ByVal strText As String, ByVal blnTimeStamp As Boolean)
+    If blnTimeStamp Then strText = Now.ToLongTimeString & " " & strText
+    Listbox.Items.Add(strText)
+    Listbox.TopIndex = Listbox.Items.Count - 1
+  End Sub
+
+  ''' <summary>
+  ''' Shows the help page, a path below the application folder that starts with a backslash, in
+  ''' the help form that Help holds; a new one is made when there is none or it was closed.
+  ''' </summary>
+  Public Sub ShowHelp(ByRef Help As frmHelp, ByVal strHelpFile As String)
+    If Help Is Nothing OrElse Help.IsDisposed Then Help = New frmHelp
+    Help.wbbHelp.Navigate(My.Application.Info.DirectoryPath & strHelpFile)
+    Help.Show()
+    Help.BringToFront()
+  End Sub
+
 End Module

@@ -36,7 +36,7 @@ Module modI2CLINCommands
 
     Public Function I2CSetMotorParam(ByVal bytAddress As Byte, ByVal bytIrun As Byte, ByVal bytIhold As Byte, ByVal bytVmax As Byte, ByVal bytVmin As Byte, ByVal intSecPos As Integer, ByVal bytShaft As Byte, ByVal bytAcc As Byte, ByVal bytPWMFreq As Byte, ByVal bytAccShape As Byte, ByVal bytStepMode As Byte, ByVal bytPWMJEn As Byte) As Byte
 
-        Call SetMotorParam("I2C", bytAddress, bytIrun, bytIhold, bytVmax, bytVmin, intSecPos, bytShaft, bytAcc, bytPWMFreq, bytAccShape, bytStepMode, bytPWMJEn)
+        Return SetMotorParam("I2C", bytAddress, bytIrun, bytIhold, bytVmax, bytVmin, intSecPos, bytShaft, bytAcc, bytPWMFreq, bytAccShape, bytStepMode, bytPWMJEn)
 
     End Function
 
@@ -86,7 +86,7 @@ Module modI2CLINCommands
 
     Public Function LINSetMotorParam(ByVal bytAddress As Byte, ByVal bytIrun As Byte, ByVal bytIhold As Byte, ByVal bytVmax As Byte, ByVal bytVmin As Byte, ByVal intSecPos As Integer, ByVal bytShaft As Byte, ByVal bytAcc As Byte, ByVal bytPWMFreq As Byte, ByVal bytAccShape As Byte, ByVal bytStepMode As Byte, ByVal bytPWMJEn As Byte) As Byte
 
-        Call SetMotorParam("LIN", bytAddress, bytIrun, bytIhold, bytVmax, bytVmin, intSecPos, bytShaft, bytAcc, bytPWMFreq, bytAccShape, bytStepMode, bytPWMJEn)
+        Return SetMotorParam("LIN", bytAddress, bytIrun, bytIhold, bytVmax, bytVmin, intSecPos, bytShaft, bytAcc, bytPWMFreq, bytAccShape, bytStepMode, bytPWMJEn)
 
     End Function
 
@@ -551,7 +551,7 @@ Module modI2CLINCommands
                 ' stored IDs live only in module fields for the running process.
                 If gbytDynID0 = 0 Then
                     MsgBox("No ID assigned for General Purpose 2 Bytes! Please assign ID first.", MsgBoxStyle.Exclamation, "No ID assigned!")
-                    Exit Function
+                    Return &HFF
                 End If
 
                 ' The frame is four bytes: dynamic ID, command, address with bit 7 set, and

@@ -20,11 +20,26 @@ Public Interface IHost
     ''' </summary>
     ReadOnly Property TextBox() As System.Windows.Forms.TextBox
 
+    ''' <summary>
+    ''' The source text of the script shown in the host's Scripting tab.
+    ''' </summary>
+    Property ScriptSource() As String
+
+    ''' <summary>
+    ''' The script the host compiled last.
+    ''' </summary>
+    ReadOnly Property CompiledScript() As IScript
+
 #End Region
 
 #Region " Host functions "
 
     Sub WriteToLog(ByVal strString As String)
+
+    ''' <summary>
+    ''' Copies the recorded calls into the host's script text.
+    ''' </summary>
+    Sub UpdateScript()
 
     ''' <summary>
     ''' The error is identified by one Byte, so codes run from 0 to 255; the title may be left
