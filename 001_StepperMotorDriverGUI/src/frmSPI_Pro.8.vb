@@ -4,6 +4,31 @@ Partial Public Class frmSPI_Pro
 
     Private blnRecordNewScript As Boolean 'True: a new script is recorded, False: commands are inserted in the existing script
 
+    ''' <summary>
+    ''' Fills the coil currents of the driver chosen in the wizard, selects the first item of each
+    ''' combo box and shows the registers of the chosen family: the watchdog and CR3 registers
+    ''' belong to the 500 family, the pre-driver registers to the 400 family.
+    ''' </summary>
+    Private Sub frmSPI_Pro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        intCurrentTable_51x = frmStall_Pro.intCurrentTable_51x
+        intCurrentTable_52x = frmStall_Pro.intCurrentTable_52x
+        intCurrentTable_53x = frmStall_Pro.intCurrentTable_53x
+        intCurrentTable_54x = frmStall_Pro.intCurrentTable_54x
+        Dim strCurrents() As String = modControl.CurrentTable(intCurrentTable_51x, intCurrentTable_52x, intCurrentTable_53x, intCurrentTable_54x)
+        If strCurrents IsNot Nothing Then cmbCur.Items.AddRange(strCurrents)
+
+        Dim bln400 As Boolean = frmWelcome.rdb400.Checked
+        pnlWR.Visible = Not bln400
+        pnlCR3.Visible = Not bln400
+        grpReadOTP_500.Visible = Not bln400
+        grpLoadOTP_500.Visible = Not bln400
+        grpReadOTP_400.Visible = bln400
+        grpLoadOTP_400.Visible = bln400
+        If Not bln400 Then tbcSPI_Pro.TabPages.Remove(PreDriver)
+
+        modControl.SelectFirstItems(Me)
+    End Sub
+
     Public Sub ShowHelp(ByVal strHelpFile As String)
         modControl.ShowHelp(Help, strHelpFile)
     End Sub

@@ -727,4 +727,34 @@ Module modControl
     Help.BringToFront()
   End Sub
 
+  ''' <summary>
+  ''' Of the four coil current tables, the one of the driver chosen in the welcome wizard; Nothing
+  ''' for a driver without one.
+  ''' </summary>
+  Public Function CurrentTable(ByVal Table51x() As String, ByVal Table52x() As String, ByVal Table53x() As String, ByVal Table54x() As String) As String()
+    Select Case frmWelcome.cmbStepperDriver.Text
+      Case "AMIS-30511", "AMIS-30512"
+        Return Table51x
+      Case "AMIS-30521", "AMIS-30522"
+        Return Table52x
+      Case "AMIS-30531", "AMIS-30532"
+        Return Table53x
+      Case "AMIS-30541", "AMIS-30542"
+        Return Table54x
+      Case Else
+        Return Nothing
+    End Select
+  End Function
+
+  ''' <summary>
+  ''' Selects the first item of every combo box below the control that has items and no selection.
+  ''' </summary>
+  Public Sub SelectFirstItems(ByVal Parent As Control)
+    For Each Child As Control In Parent.Controls
+      Dim Combo As ComboBox = TryCast(Child, ComboBox)
+      If Combo IsNot Nothing AndAlso Combo.Items.Count > 0 AndAlso Combo.SelectedIndex = -1 Then Combo.SelectedIndex = 0
+      SelectFirstItems(Child)
+    Next
+  End Sub
+
 End Module

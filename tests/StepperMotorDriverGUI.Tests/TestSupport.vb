@@ -22,8 +22,8 @@ Public Module TestSupport
     End Sub
 
     ''' <summary>
-    ''' Runs the action while a timer closes every message box that opens, answering it with
-    ''' bytAnswer, and returns the "title: text" of each.
+    ''' Runs the action while a timer closes every message box and modal dialog that opens,
+    ''' answering it with answer, and returns the "title: text" of each (a dialog's title alone).
     ''' </summary>
     Public Function CloseMessageBoxes(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim shown As New List(Of String)
@@ -33,6 +33,10 @@ Public Module TestSupport
                                         If f.GetType().Name = "MessageBoxForm" Then
                                             Dim text As Object = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                                             shown.Add(f.Text & ": " & CStr(text))
+                                            f.DialogResult = answer
+                                            f.Close()
+                                        ElseIf f.Modal Then
+                                            shown.Add(f.Text)
                                             f.DialogResult = answer
                                             f.Close()
                                         End If
