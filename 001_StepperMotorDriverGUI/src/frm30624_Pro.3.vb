@@ -4,15 +4,7 @@ Partial Public Class frm30624_Pro
     Inherits System.Windows.Forms.Form
     Implements Interfaces.IHost
 
-    Friend WithEvents ALMEVO30521_DS_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ALMEVO30522_DS_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ALMEVO30521_FS_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ALMEVO30522_FS_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ALMEVO3052x_Pic_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ALMEVO3052xMotherboard_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ALMEVO3052xDaughterboard_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-
-    Private Sub ALMEVO30521_DS_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALMEVO30521_DS_ToolStripMenuItem.Click
+    Private Sub ALMEVO30521_DS_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AMIS30521_DS_ToolStripMenuItem.Click
         ' The web copy is tried first. If it is reachable, it opens in the default handler and the
         ' local copy is never checked.
         Dim URL As String = "http://www.vendor.example/pdf/motor_controllers/almevo30521_ds.pdf"
@@ -33,7 +25,7 @@ Partial Public Class frm30624_Pro
             ' the web copy becomes reachable later.
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\Documentation\Datasheets\ALMEVO-30521_DS.pdf") = False Then
                 Windows.Forms.MessageBox.Show("ALMEVO-30521 datasheet could not be found.", "Document missing", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Me.ALMEVO30521_DS_ToolStripMenuItem.Enabled = False
+                Me.AMIS30521_DS_ToolStripMenuItem.Enabled = False
 
                 Exit Sub
             End If
@@ -54,7 +46,7 @@ Partial Public Class frm30624_Pro
         End Try
     End Sub
 
-    Private Sub ALMEVO30522_DS_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALMEVO30522_DS_ToolStripMenuItem.Click
+    Private Sub ALMEVO30522_DS_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AMIS30522_DS_ToolStripMenuItem.Click
         Dim URL As String = "http://www.vendor.example/pdf/motor_controllers/almevo30522_ds.pdf"
 
         'First try loading from website
@@ -74,7 +66,7 @@ Partial Public Class frm30624_Pro
         Try
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\Documentation\Datasheets\ALMEVO-30522_DS.pdf") = False Then
                 Windows.Forms.MessageBox.Show("ALMEVO-30522 datasheet could not be found.", "Document missing", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Me.ALMEVO30522_DS_ToolStripMenuItem.Enabled = False
+                Me.AMIS30522_DS_ToolStripMenuItem.Enabled = False
 
                 Exit Sub
             End If
@@ -93,7 +85,7 @@ Partial Public Class frm30624_Pro
         End Try
     End Sub
 
-    Private Sub ALMEVO30521_FS_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALMEVO30521_FS_ToolStripMenuItem.Click
+    Private Sub ALMEVO30521_FS_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AMIS30521_FS_ToolStripMenuItem.Click
         Dim URL As String = "http://www.vendor.example/pdf/motor_controllers/almevo30521_fs.pdf"
         'First try loading from website
         Try
@@ -112,7 +104,7 @@ Partial Public Class frm30624_Pro
         Try
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\Documentation\Feature_Sheets\ALMEVO-30521_FS.pdf") = False Then
                 Windows.Forms.MessageBox.Show("ALMEVO-30521 feature sheet could not be found.", "Document missing", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Me.ALMEVO30521_FS_ToolStripMenuItem.Enabled = False
+                Me.AMIS30521_FS_ToolStripMenuItem.Enabled = False
 
                 Exit Sub
             End If
@@ -131,7 +123,7 @@ Partial Public Class frm30624_Pro
         End Try
     End Sub
 
-    Private Sub ALMEVO30522_FS_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALMEVO30522_FS_ToolStripMenuItem.Click
+    Private Sub ALMEVO30522_FS_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AMIS30522_FS_ToolStripMenuItem.Click
         Dim URL As String = "http://www.vendor.example/pdf/motor_controllers/almevo30522_fs.pdf"
         'First try loading from website
         Try
@@ -148,7 +140,7 @@ Partial Public Class frm30624_Pro
         Try
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\Documentation\Feature_Sheets\ALMEVO-30522_FS.pdf") = False Then
                 Windows.Forms.MessageBox.Show("ALMEVO-30522 feature sheet could not be found.", "Document missing", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Me.ALMEVO30522_FS_ToolStripMenuItem.Enabled = False
+                Me.AMIS30522_FS_ToolStripMenuItem.Enabled = False
 
                 Exit Sub
             End If
@@ -171,11 +163,11 @@ Partial Public Class frm30624_Pro
     ''' Schematics are only opened from the local Documentation folder, and no web copy is tried. A
     ''' missing file disables the menu item.
     ''' </summary>
-    Private Sub ALMEVO3052xMotherboard_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALMEVO3052xMotherboard_ToolStripMenuItem.Click
+    Private Sub ALMEVO3052xMotherboard_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AMIS3052xMotherboard_ToolStripMenuItem.Click
         Try
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\Documentation\Schematics\0000-000-12873-Schematic.pdf") = False Then
                 Windows.Forms.MessageBox.Show("ALMEVO-3052x Motherboard schematic could not be found.", "Document missing", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Me.ALMEVO3052xMotherboard_ToolStripMenuItem.Enabled = False
+                Me.AMIS3052xMotherboard_ToolStripMenuItem.Enabled = False
 
                 Exit Sub
             End If
@@ -194,11 +186,11 @@ Partial Public Class frm30624_Pro
         End Try
     End Sub
 
-    Private Sub ALMEVO3052xDaughterboard_ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ALMEVO3052xDaughterboard_ToolStripMenuItem.Click
+    Private Sub ALMEVO3052xDaughterboard_ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AMIS3052xDaughterboard_ToolStripMenuItem.Click
         Try
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\Documentation\Schematics\0000-000-14131-Schematic.pdf") = False Then
                 Windows.Forms.MessageBox.Show("ALMEVO-3052x Daughterboard schematic could not be found.", "Document missing", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Me.ALMEVO3052xDaughterboard_ToolStripMenuItem.Enabled = False
+                Me.AMIS3052xDaughterboard_ToolStripMenuItem.Enabled = False
 
                 Exit Sub
             End If
@@ -221,11 +213,11 @@ Partial Public Class frm30624_Pro
     ''' The picture is local only. Process.Start opens it with the application associated with .jpg
     ''' files.
     ''' </summary>
-    Private Sub ALMEVO3052x_Pic_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALMEVO3052x_Pic_ToolStripMenuItem.Click
+    Private Sub ALMEVO3052x_Pic_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AMIS3052x_Pic_ToolStripMenuItem.Click
         Try
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\Documentation\Pictures\30521.jpg") = False Then
                 Windows.Forms.MessageBox.Show("ALMEVO-3052x picture could not be found.", "Picture missing", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Me.ALMEVO3052x_Pic_ToolStripMenuItem.Enabled = False
+                Me.AMIS3052x_Pic_ToolStripMenuItem.Enabled = False
 
                 Exit Sub
             End If

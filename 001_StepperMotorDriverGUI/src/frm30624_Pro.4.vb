@@ -3,8 +3,8 @@ Partial Public Class frm30624_Pro
     Implements Interfaces.IHost
 
     ''' <summary>
-    ''' Fills the run and hold currents of the driver chosen in the wizard, with their hex twins,
-    ''' and selects the first item of each combo box.
+    ''' Fills the run and hold currents of the driver chosen in the wizard and the other value
+    ''' selectors, with their hex twins, and selects the first item of each combo box.
     ''' </summary>
     Private Sub frm30624_Pro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         intCurrentTable_51x = frmStall_Pro.intCurrentTable_51x
@@ -21,7 +21,35 @@ Partial Public Class frm30624_Pro
             Next
         End If
 
+        ' Velocities, acceleration and the stall thresholds are 4-bit fields; the stall count
+        ' fills a whole byte of the CAN frame.
+        FillValues(cmbVmin, cmbVminHex, 15)
+        FillValues(cmbVmax, cmbVmaxHex, 15)
+        FillValues(cmbAcc, cmbAccHex, 15)
+        FillValues(cmbAbsThr, cmbAbsThrHex, 15)
+        FillValues(cmbDelThr, cmbDelThrHex, 15)
+        FillValues(cmbStallCount, cmbStallCountHex, 255)
+
         modControl.SelectFirstItems(Me)
+
+        ' The full status shows the stall threshold where the SPI form shows the microstep
+        ' position, and its flags once read; the position boxes take typed values.
+        label23.Text = "Stall Threshold:"
+        For Each lblFlag As Label In New Label() {lblTW, lblTSD, lblCPFail, lblWD, lblOpenX, lblOpenY, lblOVX, lblOVY}
+            lblFlag.Text = "..."
+        Next
+        txtSetPosAbs.Enabled = True
+        txtSetPosAbsHex.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Fills a value selector with 0 to intLast and its hex twin with the same values as &amp;H00.
+    ''' </summary>
+    Private Sub FillValues(ByVal cmbValue As ComboBox, ByVal cmbHex As ComboBox, ByVal intLast As Integer)
+        For intIndex As Integer = 0 To intLast
+            cmbValue.Items.Add(CStr(intIndex))
+            cmbHex.Items.Add(String.Format("&H{0:X2}", intIndex))
+        Next
     End Sub
 
     Public Sub ShowHelp(ByVal strHelpFile As String)
