@@ -7,7 +7,8 @@ Partial Public Class frmSPI_Pro
     ''' <summary>
     ''' Fills the coil currents of the driver chosen in the wizard, selects the first item of each
     ''' combo box and shows the registers of the chosen family: the watchdog and CR3 registers
-    ''' belong to the 500 family, the pre-driver registers to the 400 family.
+    ''' belong to the 500 family, the pre-driver registers to the 400 family, and inside the shared
+    ''' registers the fields of that family only.
     ''' </summary>
     Private Sub frmSPI_Pro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         intCurrentTable_51x = frmStall_Pro.intCurrentTable_51x
@@ -25,6 +26,33 @@ Partial Public Class frmSPI_Pro
         grpReadOTP_400.Visible = bln400
         grpLoadOTP_400.Visible = bln400
         If Not bln400 Then tbcSPI_Pro.TabPages.Remove(PreDriver)
+
+        ' Fields of one family inside the shared CR and SR groups
+        For Each ctlField As Control In New Control() {grpZeroCurrent, lblMinSLATimeText, lblMinSLATime, lblMinSLATimeHex, grpPSG, lblPSGText, lblPSG, lblPSGHex, _
+                grpSMPR, lblSMPRText, lblSMPR, lblSMPRHex, grpERROD, lblIOOutputText, lblIOOutput, lblIOOutputHex, _
+                grpTopBotSwitch, lblTopBotSwitchText, lblTopBotSwitch, lblTopBotSwitchHex, grpSLAOFF, lblSLAOFFText, lblSLAOFF, lblSLAOFFHex, _
+                lblTR, lblCPFail2, lblShortX, lblShortY}
+            ctlField.Visible = bln400
+        Next
+        For Each ctlField As Control In New Control() {grpSetSM, lblSMText, lblSM, lblSMHex, grpEMC, lblEMCText, lblEMC, lblEMCHex, _
+                lblTW, lblCPFail, lblOpenX, lblOpenY}
+            ctlField.Visible = Not bln400
+        Next
+        ' The WR has no open-coil time-out field
+        For Each ctlField As Control In New Control() {grpShortTimLimit, lblShortTimLimitText, lblShortTimLimit, lblShortTimLimitHex}
+            ctlField.Visible = False
+        Next
+
+        ' The 400 family's CR0 has a 3-bit current and no coil current table: steps 0..7
+        If bln400 Then
+            For intStep As Integer = 0 To 7
+                cmbCur.Items.Add(CStr(intStep))
+            Next
+            Do While cmbCurHex.Items.Count > 8
+                cmbCurHex.Items.RemoveAt(8)
+            Loop
+        End If
+        FillRegisterCombos()
 
         modControl.SelectFirstItems(Me)
     End Sub

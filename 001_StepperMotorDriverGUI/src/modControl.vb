@@ -119,23 +119,30 @@ Module modControl
     SaveFileDialog.InitialDirectory = strUserDataFolder & strDirectory
     Try
       Dim strFileName As String
-      Dim intIndex As Integer
       'Show the dialog box
       If SaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
         strFileName = SaveFileDialog.FileName
         'Copy the content of the indicated Listbox into the selected file
-        Using myStreamWriter As New StreamWriter(SaveFileDialog.FileName)
-          For intIndex = 0 To Listbox.Items.Count - 1
-            ' WriteLine writes each item's ToString text. The StreamWriter overwrites an existing
-            ' file rather than appending.
-            myStreamWriter.WriteLine(Listbox.Items.Item(intIndex))
-          Next
-        End Using
+        SaveListbox(Listbox, strFileName)
         SaveFileDialog.Dispose()
       End If
     Catch ex As Exception
       Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", System.Reflection.MethodInfo.GetCurrentMethod.Name & " Error")
     End Try
+  End Sub
+
+  ''' <summary>
+  ''' Writes every item, one per line, into the file. This overload has no Try, so a write failure
+  ''' goes to the caller.
+  ''' </summary>
+  Public Sub SaveListbox(ByVal Listbox As ListBox, ByVal strFileName As String)
+    Using myStreamWriter As New StreamWriter(strFileName)
+      For intIndex As Integer = 0 To Listbox.Items.Count - 1
+        ' WriteLine writes each item's ToString text. The StreamWriter overwrites an existing
+        ' file rather than appending.
+        myStreamWriter.WriteLine(Listbox.Items.Item(intIndex))
+      Next
+    End Using
   End Sub
 
   ''' <summary>
@@ -755,6 +762,193 @@ Module modControl
       If Combo IsNot Nothing AndAlso Combo.Items.Count > 0 AndAlso Combo.SelectedIndex = -1 Then Combo.SelectedIndex = 0
       SelectFirstItems(Child)
     Next
+  End Sub
+
+  ''' <summary>
+  ''' Shows the copy cursor while files are dragged over a control that takes a dropped file.
+  ''' </summary>
+  Public Sub DragEnterFile(ByVal e As DragEventArgs)
+    If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+      e.Effect = DragDropEffects.Copy
+    Else
+      e.Effect = DragDropEffects.None
+    End If
+  End Sub
+
+  ''' <summary>
+  ''' Loads the file dropped on a list, one item a line. Returns the file name, or "" when more
+  ''' than one file or a file without the extension strExtension was dropped, or the question
+  ''' asked for a list that has items was cancelled.
+  ''' </summary>
+  Public Function DropListbox(ByVal Listbox As ListBox, ByVal e As DragEventArgs, ByVal strExtension As String, ByVal strListboxDescription As String) As String
+    Dim strFileName As String = DroppedFile(e, strExtension, strListboxDescription)
+    If strFileName = "" OrElse Not ConfirmLoad(strListboxDescription, Listbox.Items.Count > 0) Then Return ""
+    Try
+      LoadListbox(Listbox, strFileName)
+      Return strFileName
+    Catch ex As Exception
+      Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "DropListbox Error")
+    End Try
+    Return ""
+  End Function
+
+  ''' <summary>
+  ''' Two-box form: loads a master file (SEND:/RECEIVED:) dropped on either box. The same checks
+  ''' as DropListbox; the question is asked when blnWarningMsg is set.
+  ''' </summary>
+  Public Function DropTextbox(ByVal Textbox1 As TextBox, ByVal Textbox2 As TextBox, ByVal e As DragEventArgs, ByVal strExtension As String, _
+                              ByVal strTextboxDescription As String, ByVal blnWarningMsg As Boolean) As String
+    Dim strFileName As String = DroppedFile(e, strExtension, strTextboxDescription)
+    If strFileName = "" OrElse Not ConfirmLoad(strTextboxDescription, blnWarningMsg) Then Return ""
+    LoadTextbox(Textbox1, Textbox2, strFileName)
+    Return strFileName
+  End Function
+
+  ''' <summary>
+  ''' One-box form: loads the whole dropped file into the box.
+  ''' </summary>
+  Public Function DropTextbox(ByVal Textbox As TextBox, ByVal e As DragEventArgs, ByVal strExtension As String, _
+                              ByVal strTextboxDescription As String, ByVal blnWarningMsg As Boolean) As String
+    Dim strFileName As String = DroppedFile(e, strExtension, strTextboxDescription)
+    If strFileName = "" OrElse Not ConfirmLoad(strTextboxDescription, blnWarningMsg) Then Return ""
+    LoadTextbox(Textbox, strFileName)
+    Return strFileName
+  End Function
+
+  ''' <summary>
+  ''' The one file of a drop when its extension is strExtension (any letter case); else "" after
+  ''' a message.
+  ''' </summary>
+  Private Function DroppedFile(ByVal e As DragEventArgs, ByVal strExtension As String, ByVal strFileDescription As String) As String
+    Dim strFiles() As String = CType(e.Data.GetData(DataFormats.FileDrop), String())
+
+    'Filter out wrong drag and drops.
+    If strFiles.Length > 1 Then
+      MessageBox.Show("It's not allowed to drag and drop more than 1 file!", "Incorrect drag and drop", _
+      MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+      Return ""
+    End If
+    If LCase(Path.GetExtension(strFiles(0))) <> "." & strExtension Then
+      MessageBox.Show("Only " & strFileDescription & " files may be dropped here (*." & strExtension & ")!", "Incorrect " & strFileDescription & " file", _
+      MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+      Return ""
+    End If
+    Return strFiles(0)
+  End Function
+
+  ''' <summary>
+  ''' The question LoadListbox asks before it replaces a list; True without asking when
+  ''' blnWarningMsg is not set.
+  ''' </summary>
+  Private Function ConfirmLoad(ByVal strDescription As String, ByVal blnWarningMsg As Boolean) As Boolean
+    If Not blnWarningMsg Then Return True
+    Return MessageBox.Show("When loading the " & strDescription & " the current " & strDescription & " will be cleared." & vbCrLf & _
+                           "Press OK to continue (current " & strDescription & " will be lost). Press Cancel to cancel this action.", "Load " _
+                           & strDescription & "?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK
+  End Function
+
+  ''' <summary>
+  ''' Sends the bytes typed in TextboxSend through SendReadData and writes the bytes of the reply,
+  ''' hex, in TextboxReceived. The bytes are hex numbers of one or two digits, an "&amp;H" in front
+  ''' allowed, with spaces, commas or line breaks between them. A CAN frame gets room for a reply
+  ''' of up to 8 data bytes; an SPI reply is as long as the frame. Text that is not hex bytes and a
+  ''' reply code give a message and leave TextboxReceived as it was (False).
+  ''' </summary>
+  Public Function SendMasterData(ByVal TextboxSend As TextBox, ByVal TextboxReceived As TextBox, ByVal blnCANMessage As Boolean) As Boolean
+    Dim strBytes() As String = TextboxSend.Text.Split(New Char() {" "c, ","c, ControlChars.Tab, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+    Dim bytData(strBytes.Length - 1) As Byte
+    Dim bytReceived() As Byte
+    Dim intIndex As Integer
+
+    For intIndex = 0 To strBytes.Length - 1
+      If Not HexByte(strBytes(intIndex), bytData(intIndex)) Then
+        MessageBox.Show("""" & strBytes(intIndex) & """ is not a hex byte." & vbCrLf & "Type the bytes to send as hex numbers of 1 or 2 digits, e.g. 01 00.", _
+                        "Incorrect Master data", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Return False
+      End If
+    Next
+    If bytData.Length = 0 Then
+      MessageBox.Show("Type the bytes to send as hex numbers of 1 or 2 digits, e.g. 01 00.", "No Master data", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+      Return False
+    End If
+
+    If blnCANMessage Then
+      bytReceived = SendReadData(bytData, True, 8)
+    Else
+      bytReceived = SendReadData(bytData)
+    End If
+    ' Index 0 is the reply code of the adapter, the bytes received follow it.
+    If ShowError(bytReceived(0), "Master Error") Then Return False
+    TextboxReceived.Text = String.Join(" ", bytReceived.Skip(1).Select(Function(bytByte) bytByte.ToString("X2")).ToArray())
+    Return True
+  End Function
+
+  ''' <summary>
+  ''' Asks for a byte (hex) and selects where it next stands in TextboxReceived, after the current
+  ''' selection, or else from the top.
+  ''' </summary>
+  Public Sub LocateByte(ByVal TextboxReceived As TextBox)
+    Dim strByte As String = InputBox("Byte to locate in the data received (hex):", "Locate").Trim()
+    Dim bytByte As Byte
+    Dim mtcByte As System.Text.RegularExpressions.Match
+
+    If strByte = "" Then Exit Sub
+    If Not HexByte(strByte, bytByte) Then
+      MessageBox.Show("""" & strByte & """ is not a hex byte.", "Locate", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+      Exit Sub
+    End If
+
+    ' A byte is two hex digits with no other hex digit beside them.
+    Dim rgxByte As New System.Text.RegularExpressions.Regex("(?<![0-9A-Fa-f])" & bytByte.ToString("X2") & "(?![0-9A-Fa-f])", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+    mtcByte = rgxByte.Match(TextboxReceived.Text, Math.Min(TextboxReceived.SelectionStart + TextboxReceived.SelectionLength, TextboxReceived.TextLength))
+    If Not mtcByte.Success Then mtcByte = rgxByte.Match(TextboxReceived.Text)
+    If Not mtcByte.Success Then
+      MessageBox.Show("Byte " & bytByte.ToString("X2") & " is not in the data received.", "Locate", MessageBoxButtons.OK, MessageBoxIcon.Information)
+      Exit Sub
+    End If
+    TextboxReceived.Focus()
+    TextboxReceived.Select(mtcByte.Index, 2)
+    TextboxReceived.ScrollToCaret()
+  End Sub
+
+  ''' <summary>
+  ''' One byte written in hex: one or two digits, an "&amp;H" in front allowed.
+  ''' </summary>
+  Private Function HexByte(ByVal strByte As String, ByRef bytByte As Byte) As Boolean
+    If strByte.ToUpper().StartsWith("&H") Then strByte = strByte.Substring(2)
+    If strByte.Length < 1 Or strByte.Length > 2 Then Return False
+    Return Byte.TryParse(strByte, Globalization.NumberStyles.AllowHexSpecifier, Nothing, bytByte)
+  End Function
+
+  ''' <summary>
+  ''' Draws one page of what the tab named strPrintTab prints: the history list, the two master
+  ''' boxes or the script. Each Print routine of a form sets strPrintTab before printing.
+  ''' </summary>
+  Public Sub PrintPageTab(ByVal strPrintTab As String, ByVal PrintDialog As PrintDialog, ByVal Listbox As ListBox, ByVal Textbox1 As TextBox, _
+                          ByVal Textbox2 As TextBox, ByVal TextboxScript As TextBox, ByVal e As PrintPageEventArgs)
+    Select Case strPrintTab
+      Case "History"
+        PrintPageListbox(PrintDialog, Listbox, e)
+      Case "Master"
+        PrintPageTextbox(PrintDialog, Textbox1, Textbox2, e)
+      Case "Scripting"
+        PrintPageTextbox(PrintDialog, TextboxScript, e)
+    End Select
+  End Sub
+
+  ''' <summary>
+  ''' The closing question of the register forms, as frmStall_Pro asks it: Yes also closes the
+  ''' welcome form, which ends the program; No keeps the form open.
+  ''' </summary>
+  Public Sub ConfirmExit(ByVal e As FormClosingEventArgs)
+    'Ask for confirmation and also close the welcome form
+    If MessageBox.Show("Are you sure you want to exit?" & ControlChars.CrLf & _
+                       "Choose No to cancel exit.", "Are you sure you want to exit?", MessageBoxButtons.YesNo, _
+                       MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+      frmWelcome.Close()
+    Else
+      e.Cancel = True
+    End If
   End Sub
 
 End Module

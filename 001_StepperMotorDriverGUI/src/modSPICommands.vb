@@ -20,6 +20,7 @@ Option Explicit On
 '''       &amp;HFD on a parity error of a 500-family status register, 255 after an exception;
 '''   (1) the raw register byte (0 when nothing was read);
 '''   (2).. the register's fields, in the order the matching setter takes them (0 on an error).
+''' The OTP readers read three registers: (1)..(3) hold their raw bytes, the fields follow from (4).
 '''
 ''' Status register parity (AMIS-305xx): D7 is 1 when D6..D0 hold an odd number of ones. A read
 ''' whose D7 does not match returns status &amp;HFD (PARITY_ERROR), fields 0, raw byte in (1).
@@ -44,6 +45,19 @@ Module modSPICommands
     Private Const ADDR_SR2 As Byte = &H6
     Private Const ADDR_SR3 As Byte = &H7
     Private Const ADDR_CR3 As Byte = &H9
+
+    ' 400 family only: PWMCR &H08 and PDRV0..PDRV7 &H09..&H10, as the form's read groups show them
+    ' (PDRV0 shares &H09 with the 500 family's CR3: the two live in different chips)
+    Private Const ADDR_PWMCR As Byte = &H8
+    Private Const ADDR_PDRV0 As Byte = &H9
+
+    ' OTP data registers 0..2 (&H11..&H13) of both families, and the 400 family's zap register:
+    ' writing OTP_ZAP to it programs the OTP data registers for good
+    Private Const ADDR_OTP0 As Byte = &H11
+    Private Const ADDR_OTP1 As Byte = &H12
+    Private Const ADDR_OTP2 As Byte = &H13
+    Private Const ADDR_OTP_ZAP As Byte = &H14
+    Private Const OTP_ZAP As Byte = &H1
 
     ''' <summary>Status of a status-register read whose parity bit (D7) does not match D6..D0.</summary>
     Public Const PARITY_ERROR As Byte = &HFD
@@ -131,6 +145,32 @@ Module modSPICommands
         bytResult(0) = 255
         Return bytResult
     End Function
+
+    ' Writes the three OTP data registers, stopping at the first error.
+    Private Function WriteOTP(ByVal bytOTP0 As Byte, ByVal bytOTP1 As Byte, ByVal bytOTP2 As Byte) As Byte
+        Dim bytResult As Byte = WriteRegister(ADDR_OTP0, bytOTP0)
+        If bytResult = 0 Then bytResult = WriteRegister(ADDR_OTP1, bytOTP1)
+        If bytResult = 0 Then bytResult = WriteRegister(ADDR_OTP2, bytOTP2)
+        Return bytResult
+    End Function
+
+    ' Reads the three OTP data registers into elements 1..3. False with the status in element 0
+    ' (and 1..3 cleared) when a read fails.
+    Private Function ReadOTPInto(ByVal bytResult() As Byte) As Boolean
+        Dim bytData As Byte
+        Dim bytAddress As Byte
+
+        For bytAddress = ADDR_OTP0 To ADDR_OTP2
+            bytResult(0) = ReadRegister(bytAddress, bytData)
+            If bytResult(0) <> 0 Then
+                Array.Clear(bytResult, 1, 3)
+                Return False
+            End If
+            bytResult(bytAddress - ADDR_OTP0 + 1) = bytData
+        Next
+        Return True
+    End Function
+
 #End Region
 
 #Region "AMIS-305xx (500 family)"
@@ -392,12 +432,57 @@ Module modSPICommands
         End Try
     End Function
 
+    ' OTP data registers 0..2, addresses &H11..&H13
+    ' OTP0: D7..D4 IREF[3:0], D3..D0 OSC[3:0]
+    ' OTP1: D7..D4 BG[3:0], D3..D1 TSD[2:0], D0 VREGEN
+    ' OTP2: D7..D1 0, D0 LOCK
+    ' Loading writes the three registers (the form offers no zapping for this family).
+    ' ReadOTP_500: (1)..(3) OTP0..OTP2, (4) OSC, (5) IREF, (6) VREGEN, (7) TSD, (8) BG, (9) LOCK
+    Public Function LoadOTP_500(ByVal bytOSC As Byte, ByVal bytIREF As Byte, ByVal bytVREGEN As Byte, ByVal bytTSD As Byte, ByVal bytBG As Byte, ByVal bytLOCK As Byte) As Byte
+        Dim blnOK As Boolean = True
+        Dim intOTP0 As Integer
+        Dim intOTP1 As Integer
+        Dim intOTP2 As Integer
+
+        Try
+            intOTP0 = PutField(bytIREF, 4, 4, blnOK) Or PutField(bytOSC, 0, 4, blnOK)
+            intOTP1 = PutField(bytBG, 4, 4, blnOK) Or PutField(bytTSD, 1, 3, blnOK) Or PutField(bytVREGEN, 0, 1, blnOK)
+            intOTP2 = PutField(bytLOCK, 0, 1, blnOK)
+            If Not blnOK Then Return ERR_GENERAL
+            Return WriteOTP(CByte(intOTP0), CByte(intOTP1), CByte(intOTP2))
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "LoadOTP_500 Error")
+            Return 255
+        End Try
+    End Function
+
+    Public Function ReadOTP_500() As Byte()
+        Dim bytResult(9) As Byte
+
+        Try
+            If ReadOTPInto(bytResult) Then
+                bytResult(4) = GetField(bytResult(1), 0, 4) 'OSC
+                bytResult(5) = GetField(bytResult(1), 4, 4) 'IREF
+                bytResult(6) = GetField(bytResult(2), 0, 1) 'VREGEN
+                bytResult(7) = GetField(bytResult(2), 1, 3) 'TSD
+                bytResult(8) = GetField(bytResult(2), 4, 4) 'BG
+                bytResult(9) = GetField(bytResult(3), 0, 1) 'LOCK
+            End If
+            Return bytResult
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "ReadOTP_500 Error")
+            Return ErrorResult(8)
+        End Try
+    End Function
+
 #End Region
 
 #Region "AMIS-30421 (400 family)"
     ' Same frame and addresses as the 500 family: CR0 &H01, CR1 &H02, CR2 &H03, SR0..SR3
-    ' &H04..&H07. Field layouts chosen from the fields the SPI form's CR0/CR2/SR groups show for
-    ' this family. D7 of the status registers is not part of any field and not checked.
+    ' &H04..&H07; no WR and no CR3, but PWMCR &H08, PDRV0..PDRV7 &H09..&H10, OTP data registers
+    ' &H11..&H13 and the OTP zap register &H14. Field layouts chosen from the fields the SPI
+    ' form's groups show for this family. D7 of the status registers is not part of any field and
+    ' not checked.
 
     ' CR0, Control Register 0, address &H01
     ' D7..D6 MINSLA (min SLA time, duration of the zero-current step: 40/120/200/360),
@@ -552,6 +637,187 @@ Module modSPICommands
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "ReadSR3_400 Error")
             Return ErrorResult(1)
+        End Try
+    End Function
+
+    ' CR1, Control Register 1, address &H02
+    ' D7 DIRCTRL (direction), D6 NXTP (NXT trigger), D5 SMPR (BEMF sampling: normal/internal
+    ' strobe), D4 ERROD (IO output: push-pull/open-drain), D3 PWMF (PWM frequency), D2 PWMJ (PWM
+    ' jitter), D1..D0 NOCROSS (non-overlapping time of top/bottom switching: 0/250/500/1000 ns)
+    ' ReadCR1_400: (2) DIRCTRL, (3) NXTP, (4) PWMF, (5) PWMJ, (6) SMPR, (7) ERROD, (8) NOCROSS
+    Public Function SetCR1_400(ByVal bytDirCtrl As Byte, ByVal bytNXTP As Byte, ByVal bytPWMF As Byte, ByVal bytPWMJ As Byte, ByVal bytSMPR As Byte, ByVal bytERROD As Byte, ByVal bytNoCross As Byte) As Byte
+        Dim blnOK As Boolean = True
+        Dim intData As Integer
+
+        Try
+            intData = PutField(bytDirCtrl, 7, 1, blnOK) Or PutField(bytNXTP, 6, 1, blnOK) Or _
+                      PutField(bytSMPR, 5, 1, blnOK) Or PutField(bytERROD, 4, 1, blnOK) Or _
+                      PutField(bytPWMF, 3, 1, blnOK) Or PutField(bytPWMJ, 2, 1, blnOK) Or _
+                      PutField(bytNoCross, 0, 2, blnOK)
+            If Not blnOK Then Return ERR_GENERAL
+            Return WriteRegister(ADDR_CR1, CByte(intData))
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetCR1_400 Error")
+            Return 255
+        End Try
+    End Function
+
+    Public Function ReadCR1_400() As Byte()
+        Dim bytResult() As Byte = NewResult(7)
+
+        Try
+            If ReadInto(ADDR_CR1, bytResult, False) Then
+                bytResult(2) = GetField(bytResult(1), 7, 1) 'DIRCTRL
+                bytResult(3) = GetField(bytResult(1), 6, 1) 'NXTP
+                bytResult(4) = GetField(bytResult(1), 3, 1) 'PWMF
+                bytResult(5) = GetField(bytResult(1), 2, 1) 'PWMJ
+                bytResult(6) = GetField(bytResult(1), 5, 1) 'SMPR
+                bytResult(7) = GetField(bytResult(1), 4, 1) 'ERROD
+                bytResult(8) = GetField(bytResult(1), 0, 2) 'NOCROSS
+            End If
+            Return bytResult
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "ReadCR1_400 Error")
+            Return ErrorResult(7)
+        End Try
+    End Function
+
+    ' PWMCR, PWM Control Register, address &H08
+    ' D7 0, D6 regulation mode (normal/modified), D5..D4 DC_MIN compensation duration
+    ' (20/16/24/0 clk), D3 top/bottom switching (0 enabled, 1 disabled), D2 DC_MIN compensation
+    ' (0 enabled, 1 disabled), D1..D0 descending compensation delay (32/40/48/64 clk)
+    ' ReadPWMCR_400: (2) regulation mode, (3) DC_MIN, (4) top/bottom, (5) DC_MIN en., (6) delay
+    Public Function SetPWMCR_400(ByVal bytRegulationMode As Byte, ByVal bytDCMin As Byte, ByVal bytTopBottomEn As Byte, ByVal bytDCMinEn As Byte, ByVal bytCompensationDelay As Byte) As Byte
+        Dim blnOK As Boolean = True
+        Dim intData As Integer
+
+        Try
+            intData = PutField(bytRegulationMode, 6, 1, blnOK) Or PutField(bytDCMin, 4, 2, blnOK) Or _
+                      PutField(bytTopBottomEn, 3, 1, blnOK) Or PutField(bytDCMinEn, 2, 1, blnOK) Or _
+                      PutField(bytCompensationDelay, 0, 2, blnOK)
+            If Not blnOK Then Return ERR_GENERAL
+            Return WriteRegister(ADDR_PWMCR, CByte(intData))
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetPWMCR_400 Error")
+            Return 255
+        End Try
+    End Function
+
+    Public Function ReadPWMCR_400() As Byte()
+        Dim bytResult() As Byte = NewResult(5)
+
+        Try
+            If ReadInto(ADDR_PWMCR, bytResult, False) Then
+                bytResult(2) = GetField(bytResult(1), 6, 1) 'regulation mode
+                bytResult(3) = GetField(bytResult(1), 4, 2) 'DC_MIN
+                bytResult(4) = GetField(bytResult(1), 3, 1) 'top/bottom switching
+                bytResult(5) = GetField(bytResult(1), 2, 1) 'DC_MIN compensation
+                bytResult(6) = GetField(bytResult(1), 0, 2) 'descending compensation delay
+            End If
+            Return bytResult
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "ReadPWMCR_400 Error")
+            Return ErrorResult(5)
+        End Try
+    End Function
+
+    ' PDRV0..PDRV7, Pre-Driver Control Registers, addresses &H09..&H10, two fields each
+    ' PDRV0 TOP_ION1, PDRV1 TOP_ION2, PDRV2 BOT_ION1, PDRV3 BOT_ION2 (current sources charging the
+    '   external MOSFETs during t1/t2): D7 0, D6..D3 ION[6:3] (field 1), D2..D0 ION[2:0] (field 2)
+    ' PDRV4: D7..D4 TOP_IOFF (field 1), D3..D0 BOT_IOFF (field 2) (discharge current sources)
+    ' PDRV5 TOP_t2/BOT_t2, PDRV6 TOP_toff/BOT_toff, PDRV7 TOP_t1/BOT_t1: D7 0, D6..D4 top
+    '   (field 1), D3 0, D2..D0 bottom (field 2)
+    ' SetPDRV_400(n, field 1, field 2) for PDRVn, n = 0..7; ReadPDRV_400(n): (2) field 1, (3) field 2
+    Private ReadOnly PDRV_SHIFT1() As Integer = {3, 3, 3, 3, 4, 4, 4, 4}
+    Private ReadOnly PDRV_WIDTH1() As Integer = {4, 4, 4, 4, 4, 3, 3, 3}
+    Private ReadOnly PDRV_WIDTH2() As Integer = {3, 3, 3, 3, 4, 3, 3, 3}
+
+    Public Function SetPDRV_400(ByVal bytPDRV As Byte, ByVal bytField1 As Byte, ByVal bytField2 As Byte) As Byte
+        Dim blnOK As Boolean = True
+        Dim intData As Integer
+
+        Try
+            If bytPDRV > 7 Then Return ERR_GENERAL
+            intData = PutField(bytField1, PDRV_SHIFT1(bytPDRV), PDRV_WIDTH1(bytPDRV), blnOK) Or _
+                      PutField(bytField2, 0, PDRV_WIDTH2(bytPDRV), blnOK)
+            If Not blnOK Then Return ERR_GENERAL
+            Return WriteRegister(CByte(ADDR_PDRV0 + bytPDRV), CByte(intData))
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetPDRV_400 Error")
+            Return 255
+        End Try
+    End Function
+
+    Public Function ReadPDRV_400(ByVal bytPDRV As Byte) As Byte()
+        Dim bytResult() As Byte = NewResult(2)
+
+        Try
+            If bytPDRV > 7 Then
+                bytResult(0) = ERR_GENERAL
+            ElseIf ReadInto(CByte(ADDR_PDRV0 + bytPDRV), bytResult, False) Then
+                bytResult(2) = GetField(bytResult(1), PDRV_SHIFT1(bytPDRV), PDRV_WIDTH1(bytPDRV))
+                bytResult(3) = GetField(bytResult(1), 0, PDRV_WIDTH2(bytPDRV))
+            End If
+            Return bytResult
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "ReadPDRV_400 Error")
+            Return ErrorResult(2)
+        End Try
+    End Function
+
+    ' OTP data registers 0..2, addresses &H11..&H13
+    ' OTP0: D7 0, D6..D5 TSD[1:0], D4..D0 OSC[4:0]
+    ' OTP1: D7..D6 0, D5..D0 BG[5:0]
+    ' OTP2: D7..D5 0, D4 LOCKBT, D3..D0 VREG[3:0]
+    ' Loading writes the three registers; zapping loads them and then writes OTP_ZAP to the zap
+    ' register &H14, which programs them for good.
+    ' ReadOTP_400: (1)..(3) OTP0..OTP2, (4) OSC, (5) TSD, (6) BG, (7) VREG, (8) LOCKBT
+    Public Function LoadOTP_400(ByVal bytOSC As Byte, ByVal bytTSD As Byte, ByVal bytBG As Byte, ByVal bytVREG As Byte, ByVal bytLOCKBT As Byte) As Byte
+        Dim blnOK As Boolean = True
+        Dim intOTP0 As Integer
+        Dim intOTP1 As Integer
+        Dim intOTP2 As Integer
+
+        Try
+            intOTP0 = PutField(bytTSD, 5, 2, blnOK) Or PutField(bytOSC, 0, 5, blnOK)
+            intOTP1 = PutField(bytBG, 0, 6, blnOK)
+            intOTP2 = PutField(bytLOCKBT, 4, 1, blnOK) Or PutField(bytVREG, 0, 4, blnOK)
+            If Not blnOK Then Return ERR_GENERAL
+            Return WriteOTP(CByte(intOTP0), CByte(intOTP1), CByte(intOTP2))
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "LoadOTP_400 Error")
+            Return 255
+        End Try
+    End Function
+
+    Public Function ZapOTP_400(ByVal bytOSC As Byte, ByVal bytTSD As Byte, ByVal bytBG As Byte, ByVal bytVREG As Byte, ByVal bytLOCKBT As Byte) As Byte
+        Dim bytResult As Byte
+
+        Try
+            bytResult = LoadOTP_400(bytOSC, bytTSD, bytBG, bytVREG, bytLOCKBT)
+            If bytResult <> 0 Then Return bytResult
+            Return WriteRegister(ADDR_OTP_ZAP, OTP_ZAP)
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "ZapOTP_400 Error")
+            Return 255
+        End Try
+    End Function
+
+    Public Function ReadOTP_400() As Byte()
+        Dim bytResult(8) As Byte
+
+        Try
+            If ReadOTPInto(bytResult) Then
+                bytResult(4) = GetField(bytResult(1), 0, 5) 'OSC
+                bytResult(5) = GetField(bytResult(1), 5, 2) 'TSD
+                bytResult(6) = GetField(bytResult(2), 0, 6) 'BG
+                bytResult(7) = GetField(bytResult(3), 0, 4) 'VREG
+                bytResult(8) = GetField(bytResult(3), 4, 1) 'LOCKBT
+            End If
+            Return bytResult
+        Catch ex As Exception
+            ShowError(ex.Message, ex.Source, ex.StackTrace, "", "ReadOTP_400 Error")
+            Return ErrorResult(7)
         End Try
     End Function
 
