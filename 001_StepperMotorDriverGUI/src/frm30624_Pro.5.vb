@@ -67,31 +67,11 @@ Partial Public Class frm30624_Pro
     End Function
 
     Public Function AMIS305xx_SetWatchdogEnable(ByVal bytWDEN As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetWatchdogEnable
-        Dim bytResult() As Byte
-
-        If bytWDEN > 1 Then 'Check value WDEN (if value is to high --> return error.
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadWR_500()
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetWR_500(bytWDEN, bytResult(3))
-        End If
-
-        Return bytResult(0)
+        Return modSPICommands.SetWatchdogEnable_500(bytWDEN)
     End Function
 
     Public Function AMIS305xx_SetWatchdogTimeout(ByVal bytWDT As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetWatchdogTimeout
-        Dim bytResult() As Byte
-
-        If bytWDT > 15 Then 'Check value WDT (if value is to high --> return error.
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadWR_500()
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetWR_500(bytResult(2), bytWDT)
-        End If
-
-        Return bytResult(0)
+        Return modSPICommands.SetWatchdogTimeout_500(bytWDT)
     End Function
 
     Public ReadOnly Property AMIS305xx_ReadWR() As Byte() Implements Interfaces.IHost.AMIS305xx_ReadWR
@@ -105,30 +85,11 @@ Partial Public Class frm30624_Pro
     End Function
 
     Public Function AMIS305xx_SetSteppingMode(ByVal bytSteppingMode As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetSteppingMode
-        Dim bytResult() As Byte
-
-        If bytSteppingMode > 6 Then 'Check value stepping mode (max = 6)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR0_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR0_500(bytSteppingMode, bytResult(3))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetSteppingMode_500(bytSteppingMode)
     End Function
 
     Public Function AMIS305xx_SetCurrent(ByVal bytCurrent As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetCurrent
-        Dim bytResult() As Byte
-
-        If bytCurrent > 31 Then 'Check value current (max = 31)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR0_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR0_500(bytResult(2), bytCurrent)
-        End If
-
-        Return bytResult(0)
+        Return modSPICommands.SetCurrent_500(bytCurrent)
     End Function
 
     Public ReadOnly Property AMIS305xx_ReadCR0() As Byte() Implements Interfaces.IHost.AMIS305xx_ReadCR0
@@ -142,68 +103,23 @@ Partial Public Class frm30624_Pro
     End Function
 
     Public Function AMIS305xx_SetDirCtrl(ByVal bytDirCtrl As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetDirCtrl
-        Dim bytResult() As Byte
-
-        If bytDirCtrl > 1 Then 'Check value (max = 1)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR1_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytDirCtrl, bytResult(3), bytResult(4), bytResult(5), bytResult(6))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetDirCtrl_500(bytDirCtrl)
     End Function
 
     Public Function AMIS305xx_SetNXTPolarity(ByVal bytNXTP As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetNXTPolarity
-        Dim bytResult() As Byte
-
-        If bytNXTP > 1 Then 'Check value (max = 1)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR1_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytNXTP, bytResult(4), bytResult(5), bytResult(6))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetNXTPolarity_500(bytNXTP)
     End Function
 
     Public Function AMIS305xx_SetPWMFrequency(ByVal bytPWMF As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetPWMFrequency
-        Dim bytResult() As Byte
-
-        If bytPWMF > 1 Then 'Check value PWMF (max = 1)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR1_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytResult(3), bytPWMF, bytResult(5), bytResult(6))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetPWMFrequency_500(bytPWMF)
     End Function
 
     Public Function AMIS305xx_SetPWMJitter(ByVal bytPWMJ As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetPWMJitter
-        Dim bytResult() As Byte
-
-        If bytPWMJ > 1 Then 'Check value PWMJ (max = 1)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR1_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytResult(3), bytResult(4), bytPWMJ, bytResult(6))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetPWMJitter_500(bytPWMJ)
     End Function
 
     Public Function AMIS305xx_SetEMCSlope(ByVal bytEMC As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetEMCSlope
-        Dim bytResult() As Byte
-
-        If bytEMC > 3 Then 'Check value EMC (max = 3)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR1_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytResult(3), bytResult(4), bytResult(5), bytEMC)
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetEMCSlope_500(bytEMC)
     End Function
 
     Public ReadOnly Property AMIS305xx_ReadCR1() As Byte() Implements Interfaces.IHost.AMIS305xx_ReadCR1
@@ -217,55 +133,19 @@ Partial Public Class frm30624_Pro
     End Function
 
     Public Function AMIS305xx_SetMotorEnable(ByVal bytMotEn As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetMotorEnable
-        Dim bytResult() As Byte
-
-        If bytMotEn > 1 Then 'Check value mot_en
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR2_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytMotEn, bytResult(3), bytResult(4), bytResult(5))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetMotorEnable_500(bytMotEn)
     End Function
 
     Public Function AMIS305xx_SetSleepMode(ByVal bytSlp As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetSleepMode
-        Dim bytResult() As Byte
-
-        If bytSlp > 1 Then 'Check value slp
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR2_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytResult(2), bytSlp, bytResult(4), bytResult(5))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetSleepMode_500(bytSlp)
     End Function
 
     Public Function AMIS305xx_SetSLAGain(ByVal bytSLAG As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetSLAGain
-        Dim bytResult() As Byte
-
-        If bytSLAG > 1 Then 'Check value SLA gain
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR2_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytResult(2), bytResult(3), bytSLAG, bytResult(5))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetSLAGain_500(bytSLAG)
     End Function
 
     Public Function AMIS305xx_SetSLATransparency(ByVal bytSLAT As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetSLATransparency
-        Dim bytResult() As Byte
-
-        If bytSLAT > 1 Then 'Check value SLA transparency
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR2_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytResult(2), bytResult(3), bytResult(4), bytSLAT)
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetSLATransparency_500(bytSLAT)
     End Function
 
     Public ReadOnly Property AMIS305xx_ReadCR2() As Byte() Implements Interfaces.IHost.AMIS305xx_ReadCR2
@@ -279,55 +159,19 @@ Partial Public Class frm30624_Pro
     End Function
 
     Public Function AMIS305xx_SetModeControl(ByVal bytModeControl As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetModeControl
-        Dim bytResult() As Byte
-
-        If bytModeControl > 3 Then 'Check Mode Control DATA (max = 3)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR3_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytModeControl, bytResult(3), bytResult(4), bytResult(5))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetModeControl_500(bytModeControl)
     End Function
 
     Public Function AMIS305xx_SetDonMaskComp(ByVal bytDonMaskComp As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetDonMaskComp
-        Dim bytResult() As Byte
-
-        If bytDonMaskComp > 3 Then 'Check Mask Compensation value (max = 3)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR3_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytResult(2), bytDonMaskComp, bytResult(4), bytResult(5))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetDonMaskComp_500(bytDonMaskComp)
     End Function
 
     Public Function AMIS305xx_SetSwitchTimeTopBot(ByVal bytSwitchTimeTopBot As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetSwitchTimeTopBot
-        Dim bytResult() As Byte
-
-        If bytSwitchTimeTopBot > 1 Then 'Check Switch Time Top/Bottom value (max = 1)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR3_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytResult(2), bytResult(3), bytSwitchTimeTopBot, bytResult(5))
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetSwitchTimeTopBot_500(bytSwitchTimeTopBot)
     End Function
 
     Public Function AMIS305xx_SetCompBridgeActTime(ByVal bytCompBridgeActTime As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetCompBridgeActTime
-        Dim bytResult() As Byte
-
-        If bytCompBridgeActTime > 3 Then 'Check Comp Bridge Act Time value (max = 3)
-            ReDim bytResult(0)
-            bytResult(0) = &HFF
-        Else
-            bytResult = modSPICommands.ReadCR3_500
-            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytResult(2), bytResult(3), bytResult(4), bytCompBridgeActTime)
-        End If
-        Return bytResult(0)
+        Return modSPICommands.SetCompBridgeActTime_500(bytCompBridgeActTime)
     End Function
 
     Public ReadOnly Property AMIS305xx_ReadCR3() As Byte() Implements Interfaces.IHost.AMIS305xx_ReadCR3

@@ -475,6 +475,242 @@ Module modSPICommands
         End Try
     End Function
 
+    ' Field setters of the 500 family as IHost offers them to scripts: each reads the register,
+    ' replaces its one field and writes the register back (read-modify-write). A value that does
+    ' not fit the field returns &HFF and nothing is read or written; a failed read returns its own
+    ' status and nothing is written.
+
+    Public Function SetWatchdogEnable_500(ByVal bytWDEN As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytWDEN > 1 Then 'Check value WDEN (if value is to high --> return error.
+            ' A one-element array is enough because only element 0 is returned. &HFF marks an
+            ' out-of-range argument, and in that case no register is read or written.
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadWR_500()
+            ' If the read fails, its own status is returned and nothing is written.
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetWR_500(bytWDEN, bytResult(3))
+        End If
+
+        Return bytResult(0)
+    End Function
+
+    Public Function SetWatchdogTimeout_500(ByVal bytWDT As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytWDT > 15 Then 'Check value WDT (if value is to high --> return error.
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadWR_500()
+            ' Keeps the WDEN read at element 2 and replaces only the timeout, which is a 4-bit
+            ' field, so 0 to 15.
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetWR_500(bytResult(2), bytWDT)
+        End If
+
+        Return bytResult(0)
+    End Function
+
+    Public Function SetSteppingMode_500(ByVal bytSteppingMode As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytSteppingMode > 6 Then 'Check value stepping mode (max = 6)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR0_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR0_500(bytSteppingMode, bytResult(3))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetCurrent_500(ByVal bytCurrent As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytCurrent > 31 Then 'Check value current (max = 31)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR0_500
+            ' Keeps the stepping mode read at element 2 and replaces only the 5-bit current, 0 to
+            ' 31.
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR0_500(bytResult(2), bytCurrent)
+        End If
+
+        Return bytResult(0)
+    End Function
+
+    Public Function SetDirCtrl_500(ByVal bytDirCtrl As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytDirCtrl > 1 Then 'Check value (max = 1)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR1_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytDirCtrl, bytResult(3), bytResult(4), bytResult(5), bytResult(6))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetNXTPolarity_500(ByVal bytNXTP As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytNXTP > 1 Then 'Check value (max = 1)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR1_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytNXTP, bytResult(4), bytResult(5), bytResult(6))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetPWMFrequency_500(ByVal bytPWMF As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytPWMF > 1 Then 'Check value PWMF (max = 1)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR1_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytResult(3), bytPWMF, bytResult(5), bytResult(6))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetPWMJitter_500(ByVal bytPWMJ As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytPWMJ > 1 Then 'Check value PWMJ (max = 1)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR1_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytResult(3), bytResult(4), bytPWMJ, bytResult(6))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetEMCSlope_500(ByVal bytEMC As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytEMC > 3 Then 'Check value EMC (max = 3)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR1_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytResult(3), bytResult(4), bytResult(5), bytEMC)
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetMotorEnable_500(ByVal bytMotEn As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytMotEn > 1 Then 'Check value mot_en
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR2_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytMotEn, bytResult(3), bytResult(4), bytResult(5))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetSleepMode_500(ByVal bytSlp As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytSlp > 1 Then 'Check value slp
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR2_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytResult(2), bytSlp, bytResult(4), bytResult(5))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetSLAGain_500(ByVal bytSLAG As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytSLAG > 1 Then 'Check value SLA gain
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR2_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytResult(2), bytResult(3), bytSLAG, bytResult(5))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetSLATransparency_500(ByVal bytSLAT As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytSLAT > 1 Then 'Check value SLA transparency
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR2_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytResult(2), bytResult(3), bytResult(4), bytSLAT)
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetModeControl_500(ByVal bytModeControl As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytModeControl > 3 Then 'Check Mode Control DATA (max = 3)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR3_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytModeControl, bytResult(3), bytResult(4), bytResult(5))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetDonMaskComp_500(ByVal bytDonMaskComp As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytDonMaskComp > 3 Then 'Check Mask Compensation value (max = 3)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR3_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytResult(2), bytDonMaskComp, bytResult(4), bytResult(5))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetSwitchTimeTopBot_500(ByVal bytSwitchTimeTopBot As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytSwitchTimeTopBot > 1 Then 'Check Switch Time Top/Bottom value (max = 1)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR3_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytResult(2), bytResult(3), bytSwitchTimeTopBot, bytResult(5))
+        End If
+        Return bytResult(0)
+    End Function
+
+    Public Function SetCompBridgeActTime_500(ByVal bytCompBridgeActTime As Byte) As Byte
+        Dim bytResult() As Byte
+
+        If bytCompBridgeActTime > 3 Then 'Check Comp Bridge Act Time value (max = 3)
+            ReDim bytResult(0)
+            bytResult(0) = &HFF
+        Else
+            bytResult = modSPICommands.ReadCR3_500
+            If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytResult(2), bytResult(3), bytResult(4), bytCompBridgeActTime)
+        End If
+        Return bytResult(0)
+    End Function
+
 #End Region
 
 #Region "AMIS-30421 (400 family)"

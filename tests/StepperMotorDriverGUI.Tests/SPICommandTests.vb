@@ -32,6 +32,15 @@ Public Class SPICommandTests
     End Sub
 
     <Fact>
+    Public Sub AFieldSetterKeepsTheOtherFieldsOfItsRegister()
+        ConnectAdapter(modEcuSimMkII.Channel.SPI)
+        modSPICommands.SetCR1_500(1, 1, 0, 1, 3)
+        Assert.Equal(0, CInt(modSPICommands.SetPWMFrequency_500(1)))
+        Assert.Equal(&HFF, CInt(modSPICommands.SetPWMFrequency_500(2)))
+        Assert.Equal(New Byte() {0, &HCF, 1, 1, 1, 1, 3}, modSPICommands.ReadCR1_500())
+    End Sub
+
+    <Fact>
     Public Sub StatusRegistersReportNoFaultAndStepsMoveSR3()
         ConnectAdapter(modEcuSimMkII.Channel.SPI)
         For Each bytStatus As Byte() In {modSPICommands.ReadSR0_500(), modSPICommands.ReadSR1_500(), modSPICommands.ReadSR2_500()}
