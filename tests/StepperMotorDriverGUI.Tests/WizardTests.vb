@@ -57,4 +57,25 @@ Public Class WizardTests
         Assert.False(Welcome.pnlStep6.Enabled)
     End Sub
 
+    <Fact>
+    Public Sub SetSPISpeedShowsTheAdaptersSpeedAndAppliesTheNewOne()
+        Dim SPI As frmSPI_Pro = OpenSPIForm()
+        Dim intShown As Integer
+        Dim answer As New Timer With {.Interval = 50}
+        AddHandler answer.Tick, Sub()
+                                    For Each SetSpeed As frmSetSpeed In Application.OpenForms.OfType(Of frmSetSpeed).ToArray()
+                                        If SetSpeed.Visible Then
+                                            intShown = CInt(SetSpeed.nudSpeed.Value)
+                                            SetSpeed.nudSpeed.Value = 750
+                                            SetSpeed.btnOK.PerformClick()
+                                        End If
+                                    Next
+                                End Sub
+        answer.Start()
+        SPI.SetSPISpeedToolStripMenuItem.PerformClick()
+        answer.Stop()
+        Assert.Equal(500, intShown)
+        Assert.Equal(New Integer() {0, 750}, modEcuSimMkII.GetSPISpeed())
+    End Sub
+
 End Class
