@@ -15,20 +15,18 @@ Partial Public Class frm30624_Pro
         If strCurrents IsNot Nothing Then
             cmbRunCurrent.Items.AddRange(strCurrents)
             cmbHoldCurrent.Items.AddRange(strCurrents)
-            For intIndex As Integer = 0 To strCurrents.Length - 1
-                cmbRunCurrentHex.Items.Add(String.Format("&H{0:X2}", intIndex))
-                cmbHoldCurrentHex.Items.Add(String.Format("&H{0:X2}", intIndex))
-            Next
+            modControl.FillIndexCombos(Nothing, cmbRunCurrentHex, strCurrents.Length)
+            modControl.FillIndexCombos(Nothing, cmbHoldCurrentHex, strCurrents.Length)
         End If
 
         ' Velocities, acceleration and the stall thresholds are 4-bit fields; the stall count
         ' fills a whole byte of the CAN frame.
-        FillValues(cmbVmin, cmbVminHex, 15)
-        FillValues(cmbVmax, cmbVmaxHex, 15)
-        FillValues(cmbAcc, cmbAccHex, 15)
-        FillValues(cmbAbsThr, cmbAbsThrHex, 15)
-        FillValues(cmbDelThr, cmbDelThrHex, 15)
-        FillValues(cmbStallCount, cmbStallCountHex, 255)
+        modControl.FillIndexCombos(cmbVmin, cmbVminHex, 16)
+        modControl.FillIndexCombos(cmbVmax, cmbVmaxHex, 16)
+        modControl.FillIndexCombos(cmbAcc, cmbAccHex, 16)
+        modControl.FillIndexCombos(cmbAbsThr, cmbAbsThrHex, 16)
+        modControl.FillIndexCombos(cmbDelThr, cmbDelThrHex, 16)
+        modControl.FillIndexCombos(cmbStallCount, cmbStallCountHex, 256)
 
         modControl.SelectFirstItems(Me)
 
@@ -40,16 +38,6 @@ Partial Public Class frm30624_Pro
         Next
         txtSetPosAbs.Enabled = True
         txtSetPosAbsHex.Enabled = True
-    End Sub
-
-    ''' <summary>
-    ''' Fills a value selector with 0 to intLast and its hex twin with the same values as &amp;H00.
-    ''' </summary>
-    Private Sub FillValues(ByVal cmbValue As ComboBox, ByVal cmbHex As ComboBox, ByVal intLast As Integer)
-        For intIndex As Integer = 0 To intLast
-            cmbValue.Items.Add(CStr(intIndex))
-            cmbHex.Items.Add(String.Format("&H{0:X2}", intIndex))
-        Next
     End Sub
 
     Public Sub ShowHelp(ByVal strHelpFile As String)

@@ -6,13 +6,6 @@ Partial Public Class frmSPI_Pro
 
 #Region "Register Helpers"
     ''' <summary>
-    ''' A value in the "&amp;H00" notation of the designer's hex combo boxes.
-    ''' </summary>
-    Private Function RegisterHex(ByVal intValue As Integer) As String
-        Return "&H" & Hex(intValue).PadLeft(2, "0"c)
-    End Function
-
-    ''' <summary>
     ''' The same for a label, where "&amp;&amp;" shows one "&amp;" (as in the designer's "Addr &amp;&amp;H01").
     ''' </summary>
     Private Function LabelHex(ByVal intValue As Integer) As String
@@ -145,13 +138,6 @@ Partial Public Class frmSPI_Pro
         FillIndexCombos(Nothing, cmbTSD_500, 8)
         FillIndexCombos(Nothing, cmbBG_500, 16)
         FillIndexCombos(Nothing, cmbLOCK_500, 2)
-    End Sub
-
-    Private Sub FillIndexCombos(ByVal cmbValue As ComboBox, ByVal cmbHex As ComboBox, ByVal intCount As Integer)
-        For intIndex As Integer = 0 To intCount - 1
-            If cmbValue IsNot Nothing Then cmbValue.Items.Add(CStr(intIndex))
-            cmbHex.Items.Add(RegisterHex(intIndex))
-        Next
     End Sub
 
     Private Sub FillIONCombo(ByVal cmbION As ComboBox, ByVal cmbMsb As ComboBox, ByVal cmbLsb As ComboBox)

@@ -951,4 +951,22 @@ Module modControl
     End If
   End Sub
 
+  ''' <summary>
+  ''' A value in the "&amp;H00" notation of the designer's hex combo boxes.
+  ''' </summary>
+  Public Function RegisterHex(ByVal intValue As Integer) As String
+    Return "&H" & Hex(intValue).PadLeft(2, "0"c)
+  End Function
+
+  ''' <summary>
+  ''' Fills a value combo box (when given) with 0 to intCount - 1 and its hex twin with the same
+  ''' values in hex notation.
+  ''' </summary>
+  Public Sub FillIndexCombos(ByVal cmbValue As ComboBox, ByVal cmbHex As ComboBox, ByVal intCount As Integer)
+    For intIndex As Integer = 0 To intCount - 1
+      If cmbValue IsNot Nothing Then cmbValue.Items.Add(CStr(intIndex))
+      cmbHex.Items.Add(RegisterHex(intIndex))
+    Next
+  End Sub
+
 End Module
