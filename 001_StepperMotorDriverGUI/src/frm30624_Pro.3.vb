@@ -331,15 +331,11 @@ Partial Public Class frm30624_Pro
     End Sub
 
     ''' <summary>
-    ''' The log file is opened only if it exists in the application directory. If LogSystemInfo did
-    ''' not produce it, nothing is shown.
+    ''' The log file is opened from the user's documents folder, where LogSystemInfo writes it (see
+    ''' modControl.ShowSystemInfo).
     ''' </summary>
     Private Sub SystemInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemInfoToolStripMenuItem.Click
-        Call LogSystemInfo("SystemInfoLog")
-
-        If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & "SystemInfoLog.txt") Then
-            Process.Start(My.Application.Info.DirectoryPath & "\" & "SystemInfoLog.txt")
-        End If
+        ShowSystemInfo()
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click

@@ -78,10 +78,17 @@ Partial Public Class frm30624_Pro
     End Function
 
     ''' <summary>
-    ''' The check box runs tmrRefresh, whose interval the Refresh Timer menu items set.
+    ''' The check box runs tmrRefresh, whose interval the Refresh Timer menu items set, and
+    ''' tmrCheckboxRefresh, which flashes the box meanwhile.
     ''' </summary>
     Private Sub chkGetFullStatus_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkGetFullStatus.CheckedChanged
         Me.tmrRefresh.Enabled = Me.chkGetFullStatus.Checked
+        Me.tmrCheckboxRefresh.Enabled = Me.chkGetFullStatus.Checked
+        Me.chkGetFullStatus.ForeColor = SystemColors.ControlText
+    End Sub
+
+    Private Sub tmrCheckboxRefresh_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrCheckboxRefresh.Tick
+        If Me.chkGetFullStatus.ForeColor = Color.Blue Then Me.chkGetFullStatus.ForeColor = SystemColors.ControlText Else Me.chkGetFullStatus.ForeColor = Color.Blue
     End Sub
 
     ''' <summary>
@@ -97,8 +104,11 @@ Partial Public Class frm30624_Pro
         End If
     End Sub
 
-    Private Sub hscSetPosAbs_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hscSetPosAbs.ValueChanged
-        ShowPosAbs(True, Me.hscSetPosAbs.Value, sender)
+    ''' <summary>
+    ''' During Scroll the bar's Value is still the old one, so the new position comes from e.NewValue.
+    ''' </summary>
+    Private Sub hscSetPosAbs_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hscSetPosAbs.Scroll
+        ShowPosAbs(True, e.NewValue, sender)
     End Sub
 
     Private Sub txtSetPosAbs_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSetPosAbs.TextChanged

@@ -416,11 +416,7 @@ Partial Public Class frmSPI_Pro
     End Sub
 
     Private Sub SystemInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemInfoToolStripMenuItem.Click
-        Call LogSystemInfo("SystemInfoLog")
-
-        If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & "SystemInfoLog.txt") Then
-            Process.Start(My.Application.Info.DirectoryPath & "\" & "SystemInfoLog.txt")
-        End If
+        ShowSystemInfo()
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click

@@ -101,6 +101,7 @@ Partial Public Class frmSPI_Pro
             pnlMasterSPI_Panel4.Enabled = False
 
             OpenToolStripMenuItem.Enabled = False
+            SaveToolStripMenuItem.Enabled = False
             SaveAsToolStripMenuItem.Enabled = False
             PrintToolStripMenuItem.Enabled = False
 
@@ -128,6 +129,7 @@ Partial Public Class frmSPI_Pro
             pnlMasterSPI_Panel4.Enabled = True
 
             OpenToolStripMenuItem.Enabled = True
+            SaveToolStripMenuItem.Enabled = True
             SaveAsToolStripMenuItem.Enabled = True
             PrintToolStripMenuItem.Enabled = True
 

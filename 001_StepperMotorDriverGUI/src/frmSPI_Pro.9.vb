@@ -6,7 +6,8 @@ Partial Public Class frmSPI_Pro
 
 #Region "Register Helpers"
     ''' <summary>
-    ''' The same for a label, where "&amp;&amp;" shows one "&amp;" (as in the designer's "Addr &amp;&amp;H01").
+    ''' A value in the "&amp;H00" notation for a label, where "&amp;&amp;" shows one "&amp;" (as in the
+    ''' designer's "Addr &amp;&amp;H01").
     ''' </summary>
     Private Function LabelHex(ByVal intValue As Integer) As String
         Return "&" & RegisterHex(intValue)
@@ -21,6 +22,7 @@ Partial Public Class frmSPI_Pro
         Dim dblValue As Double
 
         If cmbHex.SelectedIndex >= 0 Then Return CByte(cmbHex.SelectedIndex)
+        If Not IsNumeric(cmbHex.Text) Then Return 255
         dblValue = Val(cmbHex.Text)
         If dblValue < 0 Or dblValue > 255 Or dblValue <> Int(dblValue) Then Return 255
         Return CByte(dblValue)

@@ -735,6 +735,24 @@ Module modControl
   End Sub
 
   ''' <summary>
+  ''' Writes the system information log and opens it from the user's documents folder, where
+  ''' LogSystemInfo writes it. If LogSystemInfo did not produce it, nothing is shown; if no program
+  ''' opens .txt files, the error is shown.
+  ''' </summary>
+  Public Sub ShowSystemInfo()
+    Dim strLogFile As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Northwind Electronics\Stepper Motor Driver GUI\SystemInfoLog.txt"
+
+    Call LogSystemInfo("SystemInfoLog")
+    If My.Computer.FileSystem.FileExists(strLogFile) Then
+      Try
+        Process.Start(strLogFile)
+      Catch ex As Exception
+        modErrorTranslation.ShowError(ex.Message, ex.Source, ex.StackTrace, "Make sure a program that opens .txt files is installed!", "SystemInfoToolStripMenuItem_Click Error")
+      End Try
+    End If
+  End Sub
+
+  ''' <summary>
   ''' Of the four coil current tables, the one of the driver chosen in the welcome wizard; Nothing
   ''' for a driver without one.
   ''' </summary>
@@ -858,6 +876,7 @@ Module modControl
     Dim strBytes() As String = TextboxSend.Text.Split(New Char() {" "c, ","c, ControlChars.Tab, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
     Dim bytData(strBytes.Length - 1) As Byte
     Dim bytReceived() As Byte
+    Dim strReceived As String = ""
     Dim intIndex As Integer
 
     For intIndex = 0 To strBytes.Length - 1
@@ -879,7 +898,11 @@ Module modControl
     End If
     ' Index 0 is the reply code of the adapter, the bytes received follow it.
     If ShowError(bytReceived(0), "Master Error") Then Return False
-    TextboxReceived.Text = String.Join(" ", bytReceived.Skip(1).Select(Function(bytByte) bytByte.ToString("X2")).ToArray())
+    For intIndex = 1 To bytReceived.Length - 1
+      If intIndex > 1 Then strReceived &= " "
+      strReceived &= bytReceived(intIndex).ToString("X2")
+    Next
+    TextboxReceived.Text = strReceived
     Return True
   End Function
 

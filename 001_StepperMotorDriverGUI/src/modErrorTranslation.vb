@@ -387,6 +387,7 @@ Module modErrorTranslation
         'Writes the system information to the file
         Try
             ' Append is False, so each call replaces any earlier report with the same name.
+            My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Northwind Electronics\Stepper Motor Driver GUI")
             My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Northwind Electronics\Stepper Motor Driver GUI\" & strFileName & ".txt", strSystemInformation, False)
         Catch objEx As Exception
             ' A failed write is recorded only in the daily error log, with no message box from

@@ -25,7 +25,7 @@ Option Explicit On
 ''' Status register parity (AMIS-305xx): D7 is 1 when D6..D0 hold an odd number of ones. A read
 ''' whose D7 does not match returns status &amp;HFD (PARITY_ERROR), fields 0, raw byte in (1).
 ''' &amp;HFD is used by no other code in this project (modEcuSimMkII returns &amp;HFF, &amp;HFE and
-''' &amp;HFC). For the 400 family the parity is not checked (the notes only give it for the
+''' &amp;HFC). For the 400 family the parity is not checked (the data sheet only gives it for the
 ''' AMIS-305xx); D7 of its status registers is left out of every field.
 ''' </summary>
 Module modSPICommands

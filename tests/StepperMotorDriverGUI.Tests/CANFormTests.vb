@@ -42,7 +42,9 @@ Public Class CANFormTests
     <Fact>
     Public Sub APositionSetShowsInTheFullStatusAndTheRefreshFollowsTheMotion()
         Dim CAN As frm30624_Pro = OpenCANForm()
-        CAN.hscSetPosAbs.Value = 3000
+        ' Dragging the bar raises Scroll while its Value is still the old one.
+        GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke( _
+            CAN.hscSetPosAbs, New Object() {New ScrollEventArgs(ScrollEventType.ThumbTrack, 0, 3000)})
         Assert.Equal("3000", CAN.txtSetPosAbs.Text)
         Assert.Equal("&H0BB8", CAN.txtSetPosAbsHex.Text)
         CAN.txtSetPosAbsHex.Text = "&H09C4"
@@ -58,12 +60,18 @@ Public Class CANFormTests
         Assert.Equal("Motor Moving", CAN.lblTW.Text)
         Assert.Equal("PWM Active", CAN.lblOVY.Text)
 
+        ' The ticked box flashes while the refresh runs.
         CAN.chkGetFullStatus.Checked = True
+        Dim blnFlashed As Boolean = False
         Dim until As Date = Now.AddSeconds(5)
         Do While CAN.lblActPos.Text <> "2500" AndAlso Now < until
             Pump(100)
+            blnFlashed = blnFlashed Or CAN.chkGetFullStatus.ForeColor = Color.Blue
         Loop
         CAN.chkGetFullStatus.Checked = False
+        Assert.True(blnFlashed)
+        Assert.Equal(SystemColors.ControlText, CAN.chkGetFullStatus.ForeColor)
+        Assert.False(CAN.tmrCheckboxRefresh.Enabled)
         Assert.Equal("2500", CAN.lblActPos.Text)
         Assert.Equal("Motor Standing Still", CAN.lblTW.Text)
         Assert.Equal("PWM Inactive", CAN.lblOVY.Text)

@@ -106,8 +106,10 @@ Public Class FormToolsTests
         SPI.tbcSPI_Pro.SelectedTab = SPI.tbcSPI_Pro.TabPages("Scripting")
         CloseMessageBoxes(Sub() SPI.btnRecordScript.PerformClick(), DialogResult.Yes)
         Assert.Equal("Stop Recording", SPI.btnRecordScript.Text)
+        Assert.False(SPI.SaveToolStripMenuItem.Enabled)
         SPI.strRecordedScript &= vbTab & vbTab & "bytReturnResult = New Byte() {Host.AMIS305xx_SetCR0(&H45)}" & vbCrLf
         SPI.btnRecordScript.PerformClick()
+        Assert.True(SPI.SaveToolStripMenuItem.Enabled)
 
         SPI.btnScriptRun.PerformClick()
         Assert.Equal(0, SPI.lvwErrors.Items.Count)
@@ -204,6 +206,20 @@ Public Class FormToolsTests
             Assert.Equal(blnFileTab, SPI.SaveAsToolStripMenuItem.Enabled)
             Assert.Equal(blnFileTab, SPI.PrintToolStripMenuItem.Enabled)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' The log is opened where LogSystemInfo writes it. This machine has no program for .txt files,
+    ''' so opening it shows the error, and the program goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub SystemInformationOpensTheLogLogSystemInfoWrote()
+        Dim SPI As frmSPI_Pro = OpenSPIForm()
+        Dim strLogFile As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Northwind Electronics", "Stepper Motor Driver GUI", "SystemInfoLog.txt")
+        Dim datBefore As Date = Now.AddSeconds(-1)
+        Dim shown = CloseMessageBoxes(Sub() SPI.SystemInfoToolStripMenuItem.PerformClick())
+        Assert.True(IO.File.GetLastWriteTime(strLogFile) >= datBefore)
+        Assert.Contains(shown, Function(s) s.StartsWith("SystemInfoToolStripMenuItem_Click Error: "))
     End Sub
 
     <Fact>

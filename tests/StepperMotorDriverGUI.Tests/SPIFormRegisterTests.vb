@@ -117,6 +117,11 @@ Public Class SPIFormRegisterTests
         SPI.cmbOSC_500.Text = "&H40"
         modEcuSimMkII.SendData(New Byte() {&H91, &H33})
         shown = CloseMessageBoxes(Sub() SPI.btnLoadOTD_500.PerformClick())
+        Assert.Contains(shown, Function(s) s.StartsWith("btnLoadOTD_500_Click Error: Next error occured: The value does not fit its register field"))
+        Assert.Equal(&H33, CInt(ChipRegister(&H11)))
+        ' and as text that is no number
+        SPI.cmbOSC_500.Text = "xyz"
+        shown = CloseMessageBoxes(Sub() SPI.btnLoadOTD_500.PerformClick())
         Assert.Contains(shown, Function(s) s.StartsWith("btnLoadOTD_500_Click Error: "))
         Assert.Equal(&H33, CInt(ChipRegister(&H11)))
         Assert.Equal(intLines, SPI.lstSPIHistory.Items.Count)

@@ -9,6 +9,9 @@ Public Module WizardSupport
     ''' <summary>The super-user file that SpecialSettings reads.</summary>
     Public ReadOnly SuperUserFile As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Contoso Devices", "Stepper Motor Driver GUI", "Settings_SuperUser.txt")
 
+    ''' <summary>The super-user file the user had before the tests (Nothing: none), which CloseAllForms puts back.</summary>
+    Private ReadOnly bytUsersSuperUserFile() As Byte = If(IO.File.Exists(SuperUserFile), IO.File.ReadAllBytes(SuperUserFile), Nothing)
+
     ''' <summary>
     ''' Shows a fresh welcome form, with the update check pointed at a file in the test folder and
     ''' the super-user file holding the given lines (none: no file).
@@ -74,14 +77,16 @@ Public Module WizardSupport
 
     ''' <summary>
     ''' Disposes every open form (no closing questions), so the next test gets fresh default
-    ''' instances, and removes the super-user file.
+    ''' instances, and puts back the super-user file the user had (or removes the tests' one).
     ''' </summary>
     Public Sub CloseAllForms()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             f.Dispose()
         Next
         Application.DoEvents()
+        ' SpecialSettings leaves the file open, so it is deleted and written anew.
         If IO.File.Exists(SuperUserFile) Then IO.File.Delete(SuperUserFile)
+        If bytUsersSuperUserFile IsNot Nothing Then IO.File.WriteAllBytes(SuperUserFile, bytUsersSuperUserFile)
     End Sub
 
 End Module
