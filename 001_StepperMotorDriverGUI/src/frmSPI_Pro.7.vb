@@ -167,8 +167,11 @@ Partial Public Class frmSPI_Pro
                 intCount += 1
             End While
             txtScript.SelectionStart = intIndex
-            ' The length runs to the next line break, so the whole error line is highlighted.
-            txtScript.SelectionLength = txtScript.Text.IndexOf(Environment.NewLine, intIndex + 1) - intIndex
+            ' The length runs to the next line break, or to the end of the text on the last line,
+            ' so the whole error line is highlighted.
+            Dim intLineEnd As Integer = txtScript.Text.IndexOf(Environment.NewLine, intIndex + 1)
+            If intLineEnd < 0 Then intLineEnd = txtScript.Text.Length
+            txtScript.SelectionLength = intLineEnd - intIndex
             txtScript.ScrollToCaret()
         End If
 
