@@ -1,7 +1,7 @@
 Public Class frmScriptInsert
     Private Sub frmScriptInsert_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lstScript.Items.Clear()       'Clear the ListBox
-        Dim arrScript() As String = Split(frmSPI_Pro.txtScript.Text, Chr(13))   'Fill the ListBox line-by-line with the script so the user is sure to insert the recorded actions in the correct order.
+        Dim arrScript() As String = Split(Replace(frmSPI_Pro.txtScript.Text, vbCrLf, vbCr), Chr(13))   'Fill the ListBox line-by-line with the script so the user is sure to insert the recorded actions in the correct order.
         Dim intCount As Integer
         For intCount = 0 To UBound(arrScript)
             lstScript.Items.Add(arrScript(intCount))
