@@ -351,7 +351,7 @@ Public Class frmStall_Pro
     ''' </summary>
     Private Sub SetStepsMotor()
         nudSteps.Minimum = 0
-        nudSteps.Maximum = 600
+        nudSteps.Maximum = 36000
 
         Select Case cmbSteps.SelectedIndex
             Case 0 'fs/r
@@ -393,12 +393,12 @@ Public Class frmStall_Pro
         Dim intTemp As Integer
 
         ' The sample count is lowered until the interval comes out positive. The loop ends with
-        ' intSampleCount at 0 or below when no interval fits.
-        While (intSampleCount >= 0)
+        ' intSampleCount at 0 when no interval fits.
+        While (intSampleCount > 0)
             ' 1000000 / decFreq is the step period in µs. Example: 1000 Hz gives 1000 µs.
             ' Subtracting an update delay of 50 and a transient delay of 150 leaves 800, and
-            ' dividing by nudADCSMPCNT = 1 gives 800 µs.
-            intTemp = Convert.ToInt32(Math.Floor((1000000 / decFreq - nudADCSUDLY.Value - nudADCTRDLY.Value) / nudADCSMPCNT.Value))
+            ' dividing by a sample count of 1 gives 800 µs.
+            intTemp = Convert.ToInt32(Math.Floor((1000000 / decFreq - nudADCSUDLY.Value - nudADCTRDLY.Value) / intSampleCount))
             If (intTemp > 0) Then
                 Exit While
             End If
