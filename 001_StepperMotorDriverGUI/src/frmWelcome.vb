@@ -1058,30 +1058,31 @@ Public Class frmWelcome
 
         ' Verify if file exists
         If My.Computer.FileSystem.FileExists(SpecialSettingsFile) = True Then
-            Dim Reader As New StreamReader(SpecialSettingsFile)
+            Using Reader As New StreamReader(SpecialSettingsFile)
 
-            Do While Reader.EndOfStream = False
-                strInputString = Reader.ReadLine()
-                Select Case strInputString
-                    ' Get some settings that are only made for a super user
-                    Case "TEST CURRENT"
-                        strSplitString = Split(strInputString, " ")
-                        If UBound(strSplitString) = 1 Then
-                            If strSplitString(0) = "TEST_CURRENT" And Val(strSplitString(1)) >= 0 And Val(strSplitString(1)) <= 31 Then
-                                intTestCurrent = Val(strSplitString(1))
+                Do While Reader.EndOfStream = False
+                    strInputString = Reader.ReadLine()
+                    Select Case strInputString
+                        ' Get some settings that are only made for a super user
+                        Case If(strInputString.StartsWith("TEST_CURRENT "), strInputString, "TEST CURRENT")
+                            strSplitString = Split(strInputString, " ")
+                            If UBound(strSplitString) = 1 Then
+                                If strSplitString(0) = "TEST_CURRENT" And Val(strSplitString(1)) >= 0 And Val(strSplitString(1)) <= 31 Then
+                                    intTestCurrent = Val(strSplitString(1))
+                                End If
                             End If
-                        End If
-                    Case "MOTOR MODULE 500"
-                        'Enable Motor Module 500
-                        rdbMotorModule.Enabled = True
-                    Case "EVK 400"
-                        blnEVK400 = True
-                    Case "EVK 500 CAN"
-                        blnEVK500CAN = True
-                    Case "OTP 400"
-                        blnOTP400 = True
-                End Select
-            Loop
+                        Case "MOTOR MODULE 500"
+                            'Enable Motor Module 500
+                            rdbMotorModule.Enabled = True
+                        Case "EVK 400"
+                            blnEVK400 = True
+                        Case "EVK 500 CAN"
+                            blnEVK500CAN = True
+                        Case "OTP 400"
+                            blnOTP400 = True
+                    End Select
+                Loop
+            End Using
         End If
 
     End Sub
@@ -1093,39 +1094,38 @@ Public Class frmWelcome
         Dim strSplit() As String
 
         Try
-            Dim _WebClient As New System.Net.WebClient()
-            Dim _Stream As New IO.StreamReader(_WebClient.OpenRead(strUpdateFilePath))
-            Do
-                strLine = _Stream.ReadLine
-                If strLine.StartsWith("Version number:") = True Then
-                    strSplit = Split(strLine.Substring(16), ".")
-                    dblMajor = strSplit(0)
-                    dblMinor = strSplit(1)
+            Using _WebClient As New System.Net.WebClient()
+                Using _Stream As New IO.StreamReader(_WebClient.OpenRead(strUpdateFilePath))
+                    Do
+                        strLine = _Stream.ReadLine
+                        If strLine.StartsWith("Version number:") = True Then
+                            strSplit = Split(strLine.Substring(16), ".")
+                            dblMajor = strSplit(0)
+                            dblMinor = strSplit(1)
 
-                    If My.Application.Info.Version.Major < dblMajor Then
-                        CheckUpdate = True
-                    ElseIf My.Application.Info.Version.Major = dblMajor Then
-                        If My.Application.Info.Version.Minor < dblMinor Then
-                            CheckUpdate = True
-                        Else
-                            CheckUpdate = False
+                            If My.Application.Info.Version.Major < dblMajor Then
+                                CheckUpdate = True
+                            ElseIf My.Application.Info.Version.Major = dblMajor Then
+                                If My.Application.Info.Version.Minor < dblMinor Then
+                                    CheckUpdate = True
+                                Else
+                                    CheckUpdate = False
+                                End If
+                            Else
+                                CheckUpdate = False
+                            End If
+
+                        ElseIf strLine.StartsWith("Install Wizard location:") = True Then
+                            strUpdateLink = strLine.Substring(25)
+                            If IsWebLink(strUpdateLink) = False Then
+                                strUpdateLink = Nothing
+                                CheckUpdate = False
+                            End If
+                            Exit Do
                         End If
-                    Else
-                        CheckUpdate = False
-                    End If
-
-                ElseIf strLine.StartsWith("Install Wizard location:") = True Then
-                    strUpdateLink = strLine.Substring(25)
-                    If IsWebLink(strUpdateLink) = False Then
-                        strUpdateLink = Nothing
-                        CheckUpdate = False
-                    End If
-                    Exit Do
-                End If
-            Loop Until strLine Is Nothing
-
-            _Stream.Close()
-            _WebClient.Dispose()
+                    Loop Until strLine Is Nothing
+                End Using
+            End Using
         Catch ex As Exception
             CheckUpdate = False
         End Try

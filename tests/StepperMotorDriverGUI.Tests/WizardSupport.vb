@@ -84,7 +84,6 @@ Public Module WizardSupport
             f.Dispose()
         Next
         Application.DoEvents()
-        ' SpecialSettings leaves the file open, so it is deleted and written anew.
         If IO.File.Exists(SuperUserFile) Then IO.File.Delete(SuperUserFile)
         If bytUsersSuperUserFile IsNot Nothing Then IO.File.WriteAllBytes(SuperUserFile, bytUsersSuperUserFile)
     End Sub
