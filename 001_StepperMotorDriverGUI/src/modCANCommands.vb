@@ -63,7 +63,7 @@ Module modCANCommands
                         myException.StackTrace, _
                         "", _
                         "GetReg Error")
-            ReceiveArray(0) = 255
+            ReceiveArray = New Byte() {255}
         End Try
 
         Return ReceiveArray
@@ -76,7 +76,7 @@ Module modCANCommands
     ' OK : 00001010,11111111,00000000,00010000,01001101,45,0,2
     Public Function GetCANFirmware() As Byte()
         Dim SendArray(3) As Byte
-        Dim ReceiveArray(3) As Byte
+        Dim ReceiveArray(7) As Byte
         Dim i As Integer
 
         Try
