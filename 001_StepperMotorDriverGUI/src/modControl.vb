@@ -24,6 +24,9 @@ Module modControl
   ''' </summary>
   Private PrintFont As Font
 
+  'Set by the file-reading LoadTextbox overloads when the file could not be loaded.
+  Public mblnLoadFailed As Boolean
+
   'Variable that keeps the program path variable.
   Private strUserDataFolder As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\EvlaNix\Stepper Motor Driver GUI\"
   ''' <summary>
@@ -182,6 +185,7 @@ Module modControl
         'Set strFileName to the file loaded
         strFileName = OpenFileDialog.FileName
         LoadTextbox(Textbox1, Textbox2, strFileName)
+        If mblnLoadFailed Then Return ""
         Return strFileName
       End If
     Catch ex As Exception
@@ -194,7 +198,7 @@ Module modControl
   ''' Reads a master file. Blank lines and lines starting with # are skipped everywhere, so blank
   ''' lines inside the sent text are not restored. The first other line must be exactly "SEND:";
   ''' otherwise an error message is shown and both boxes stay cleared. Lines after it go to
-  ''' Textbox1, each followed by vbCrLf.
+  ''' Textbox1, and those after "RECEIVED:" to Textbox2, each followed by vbCrLf.
   ''' </summary>
   Public Sub LoadTextbox(ByVal Textbox1 As TextBox, ByVal Textbox2 As TextBox, ByVal strFileName As String)
     'Load the content of the loaded Sender into textbox.
@@ -203,6 +207,7 @@ Module modControl
     Dim SendSection As Boolean = False
     Textbox1.Clear()
     Textbox2.Clear()
+    mblnLoadFailed = False
     Try
       'Read the content of the loaded file and copy it into the textboxes.
       Using myStreamReader As StreamReader = New StreamReader(strFileName)
@@ -215,21 +220,25 @@ Module modControl
             ' them unrecognised.
             If Not FirstLineRead And Not line = "SEND:" Then
               MessageBox.Show("First line that doesn't start with '#' should be ""SEND:""!" & vbCrLf & "Master file could not be read.", "Incorrect Master file.", MessageBoxButtons.OK, MessageBoxIcon.Error)
+              mblnLoadFailed = True
               Exit Sub
             Else
               FirstLineRead = True
             End If
             If Not SendSection And Not line = "RECEIVED:" And Not line = "SEND:" Then
               Textbox1.Text = Textbox1.Text & line & vbCrLf
+            ElseIf SendSection Then
+              Textbox2.Text = Textbox2.Text & line & vbCrLf
             Else
-              ' The "SEND:" line itself is not copied. "RECEIVED:" ends the read, so nothing after
-              ' it is loaded.
-              If line = "RECEIVED:" Then Exit Sub
+              ' The "SEND:" line itself is not copied. Lines after "RECEIVED:" go to
+              ' Textbox2.
+              If line = "RECEIVED:" Then SendSection = True
             End If
           End If
         Loop
       End Using
     Catch ex As Exception
+      mblnLoadFailed = True
       Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "LoadTextBox Error")
     End Try
   End Sub
@@ -321,6 +330,7 @@ Module modControl
         'Set strFileName to the file loaded
         strFileName = OpenFileDialog.FileName
         LoadTextbox(Textbox, strFileName)
+        If mblnLoadFailed Then Return ""
         Return strFileName
       End If
     Catch ex As Exception
@@ -337,6 +347,7 @@ Module modControl
     'Load the content of the loaded Sender into textbox.
     Dim strTextboxContent As String
     Textbox.Clear()
+    mblnLoadFailed = False
     Try
       'Read the content of the loaded file and copy it into the textbox.
       Using myStreamReader As StreamReader = New StreamReader(strFileName)
@@ -344,6 +355,7 @@ Module modControl
       End Using
       Textbox.Text = strTextboxContent
     Catch ex As Exception
+      mblnLoadFailed = True
       Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "LoadTextBox Error")
     End Try
   End Sub
@@ -819,6 +831,7 @@ Module modControl
     Dim strFileName As String = DroppedFile(e, strExtension, strTextboxDescription)
     If strFileName = "" OrElse Not ConfirmLoad(strTextboxDescription, blnWarningMsg) Then Return ""
     LoadTextbox(Textbox1, Textbox2, strFileName)
+    If mblnLoadFailed Then Return ""
     Return strFileName
   End Function
 
@@ -830,6 +843,7 @@ Module modControl
     Dim strFileName As String = DroppedFile(e, strExtension, strTextboxDescription)
     If strFileName = "" OrElse Not ConfirmLoad(strTextboxDescription, blnWarningMsg) Then Return ""
     LoadTextbox(Textbox, strFileName)
+    If mblnLoadFailed Then Return ""
     Return strFileName
   End Function
 
