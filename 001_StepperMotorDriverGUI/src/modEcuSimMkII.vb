@@ -18,7 +18,7 @@ Module modEcuSimMkII
     Private mintFilterLow As Integer = 0
     Private mintFilterHigh As Integer = 1023
     Private mbytAddressMode As Byte = 0
-    Private mintAddress As Byte = 0
+    Private mintAddress As Integer = 0
     Private mbytIgnoreGenCalls As Byte = 0
     Private mbytCRCType As Byte = 0
 
@@ -588,8 +588,6 @@ Module modEcuSimMkII
         If bytReturn = &H0 Then
             mintI2CBaudrate = intBaudrate
             mbytAddressMode = bytAddressMode
-            ' mintAddress is declared Byte, so the Integer address must lie in 0 to 255 to be
-            ' stored.
             mintAddress = intAddress
             mbytIgnoreGenCalls = bytIgnoreGenCalls
         End If
