@@ -183,7 +183,7 @@ Module modErrorTranslation
                                 "Please, report these errors by sending back this error log file.", _
                                 "Too many errors reported today", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-        Catch objReadOnly As Data.ReadOnlyException
+        Catch objReadOnly As UnauthorizedAccessException
             MessageBox.Show("Error can not be logged because Error Log File is read only! Please, make sure this file can be written.", "Error logging problem", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch objEx As Exception
             MessageBox.Show("Next error occured: " & vbNewLine & objEx.Message & vbNewLine & objEx.Source & vbNewLine & objEx.StackTrace & "Please, report this error.", "LogError Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -213,9 +213,12 @@ Module modErrorTranslation
         'Get processor information
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Hardware\Description\System\CentralProcessor", False)
-            For intCount = 0 To objRegistryKey.GetValueNames.Length
+            strPolicy = objRegistryKey.GetSubKeyNames
+            objRegistryKey.Close()
+            For intCount = 0 To strPolicy.Length - 1
                 objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Hardware\Description\System\CentralProcessor\" & intCount, False)
                 strProcessorInfo = strProcessorInfo & objRegistryKey.GetValue("ProcessorNameString") & ", "
+                objRegistryKey.Close()
             Next
 
             ' Drops the trailing ", " added after the last name. If nothing was appended, the
@@ -229,6 +232,7 @@ Module modErrorTranslation
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\.NETFramework\Policy\Upgrades", False)
             strPolicy = objRegistryKey.GetValueNames
+            objRegistryKey.Close()
             For intCount = 0 To UBound(strPolicy)
                 strDotNETFramework = strDotNETFramework & strPolicy(intCount) & ", "
             Next
@@ -243,6 +247,7 @@ Module modErrorTranslation
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Adobe\Acrobat Reader", False)
             strPolicy = objRegistryKey.GetSubKeyNames
+            objRegistryKey.Close()
             For intCount = 0 To UBound(strPolicy)
                 strAdobeAcrobatReader = strAdobeAcrobatReader & strPolicy(intCount) & ", "
             Next
@@ -255,6 +260,7 @@ Module modErrorTranslation
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Macromedia\Flashplayer", False)
             strFlash = CType(objRegistryKey.GetValue("CurrentVersion"), String)
+            objRegistryKey.Close()
         Catch objEx As Exception
             strFlash = "Problem during reading register! (" & objEx.Message & ", " & objEx.Source & ", " & objEx.StackTrace & ")"""
         End Try
@@ -263,6 +269,7 @@ Module modErrorTranslation
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Internet Explorer", False)
             strInternetExplorer = CType(objRegistryKey.GetValue("Version"), String)
+            objRegistryKey.Close()
         Catch objEx As Exception
             strInternetExplorer = "Problem during reading register! (" & objEx.Message & ", " & objEx.Source & ", " & objEx.StackTrace & ")"""
         End Try
@@ -275,6 +282,7 @@ Module modErrorTranslation
             ' GetValue("") reads the key's default value, which is used below as the file path
             ' passed to FileVersionInfo.
             strEcuSimMK2COMVersion = objRegistryKey.GetValue("")
+            objRegistryKey.Close()
 
             objFileVersion = FileVersionInfo.GetVersionInfo(strEcuSimMK2COMVersion)
             strEcuSimMK2COMVersion = objFileVersion.FileVersion
@@ -286,6 +294,7 @@ Module modErrorTranslation
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\App Paths\EcuSimMkIILib.exe", False)
             strEcuSimMkIICOMPath = objRegistryKey.GetValue("")
+            objRegistryKey.Close()
         Catch objEx As Exception
             strEcuSimMkIICOMPath = "Problem during reading register! (" & objEx.Message & ", " & objEx.Source & ", " & objEx.StackTrace & ")"""
         End Try
@@ -314,6 +323,7 @@ Module modErrorTranslation
 
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\NEC Electronics Tools\Installer\Settings", False)
             strMinicube2Programmer = CType(objRegistryKey.GetValue("RootDir"), String)
+            objRegistryKey.Close()
             objIOBrowser = New System.IO.DirectoryInfo(strMinicube2Programmer & "\QBP")
             objDirs = objIOBrowser.GetDirectories()
 
@@ -333,10 +343,12 @@ Module modErrorTranslation
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\IAR Systems\Installed Products", False)
             strPolicy = objRegistryKey.GetSubKeyNames
+            objRegistryKey.Close()
             ' Each installed product is a subkey, and its ProductVersion value is listed in order.
-            For intCount = 0 To objRegistryKey.SubKeyCount - 1
+            For intCount = 0 To UBound(strPolicy)
                 objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\IAR Systems\Installed Products\" & strPolicy(intCount))
                 strIARVersion = strIARVersion & objRegistryKey.GetValue("ProductVersion") & ", "
+                objRegistryKey.Close()
             Next
             strIARVersion = Trim(Left(strIARVersion, strIARVersion.Length - 2))
         Catch objEx As Exception
