@@ -618,7 +618,7 @@ Module modControl
 
       If Printdialog.PrinterSettings.PrintRange = PrintRange.AllPages Then
         'Create string line that contains each line of the Textbox.Text string.
-        strLine = Textbox.Text.Split(vbCr)
+        strLine = Replace(Textbox.Text, vbCrLf, vbCr).Split(vbCr)
 
         'Loop from current text line to page end line
         Do While mintPrintLine < intPageEndLine
@@ -639,7 +639,7 @@ Module modControl
         End If
       ElseIf Printdialog.PrinterSettings.PrintRange = PrintRange.Selection Then
         'Create string line that contains each line of the selected text.
-        strLine = Textbox.SelectedText.Split(vbCr)
+        strLine = Replace(Textbox.SelectedText, vbCrLf, vbCr).Split(vbCr)
         'Loop from current text line to page end line
         Do While mintPrintLine < intPageEndLine
           'Check if there are more pages.
