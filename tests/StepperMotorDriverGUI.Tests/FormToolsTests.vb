@@ -84,6 +84,19 @@ Public Class FormToolsTests
         Assert.Equal("00 00 00 45", SPI.txtSPIDataReceived.Text)
         Assert.Equal("Master data not saved", SPI.lblLoadedMaster.Text)
         Assert.True(SPI.cmsMaster_Locate.Enabled)
+
+        ' A saved file brings back both boxes; a file that fails to load leaves the label.
+        Dim strFile As String = IO.Path.Combine(strFolder, "Frame.mst")
+        Dim strBadFile As String = IO.Path.Combine(strFolder, "Bad.mst")
+        IO.File.WriteAllText(strFile, "#Saved" & vbCrLf & "SEND:" & vbCrLf & "81 45" & vbCrLf & vbCrLf & "RECEIVED:" & vbCrLf & "00 00 00 45" & vbCrLf)
+        IO.File.WriteAllText(strBadFile, "RECEIVED:" & vbCrLf)
+        CloseMessageBoxes(Sub() Drop(SPI.txtSPIDataToSend, strFile))
+        Assert.Equal("81 45" & vbCrLf, SPI.txtSPIDataToSend.Text)
+        Assert.Equal("00 00 00 45" & vbCrLf, SPI.txtSPIDataReceived.Text)
+        Assert.Equal(strFile, SPI.lblLoadedMaster.Text)
+        Dim shown = CloseMessageBoxes(Sub() Drop(SPI.txtSPIDataToSend, strBadFile))
+        Assert.Contains(shown, Function(s) s.StartsWith("Incorrect Master file.: "))
+        Assert.Equal(strFile, SPI.lblLoadedMaster.Text)
     End Sub
 
     <Fact>
@@ -119,6 +132,14 @@ Public Class FormToolsTests
         Assert.Equal(2, CInt(modSPICommands.ReadCR0_500()(2)))
         SPI.btnScriptStop.PerformClick()
         Assert.True(SPI.btnScriptRun.Enabled)
+
+        SPI.txtScript.Text = "Line 1" & vbCrLf & "Line 2" & vbCrLf & "Line 3"
+        Dim Insert As frmScriptInsert = MyProject.Forms.frmScriptInsert
+        Insert.Show()
+        Insert.lstScript.SelectedIndex = 1
+        Insert.btnOK.PerformClick()
+        Assert.Equal("Line 1" & vbCrLf, SPI.strFirstPartScript)
+        Assert.Equal("Line 2" & vbCrLf & "Line 3" & vbCrLf, SPI.strSecondPartScript)
     End Sub
 
     <Fact>
@@ -133,6 +154,14 @@ Public Class FormToolsTests
         Assert.True(SPI.lblErrorScriptTab.Visible)
         Assert.False(SPI.splScript.Panel2Collapsed)
         Assert.False(SPI.btnScriptStop.Enabled)
+
+        ' Activating an error on the last line, which has no line break after it, selects that line.
+        SPI.txtScript.Text = ScriptText(vbTab & vbTab & "Host.AMIS305xx_SetCR0(&H45)") & vbCrLf & "Junk"
+        SPI.btnScriptRun.PerformClick()
+        Dim Item As ListViewItem = SPI.lvwErrors.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "19")
+        Item.Selected = True
+        GetType(ListView).GetMethod("OnItemActivate", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(SPI.lvwErrors, New Object() {EventArgs.Empty})
+        Assert.Equal("Junk", SPI.txtScript.SelectedText.Trim())
     End Sub
 
     <Fact>

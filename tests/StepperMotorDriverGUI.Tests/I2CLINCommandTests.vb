@@ -3,6 +3,8 @@ Public Class I2CLINCommandTests
     <Fact>
     Public Sub SetsI2CMotorParametersPerAddress()
         ConnectAdapter(modEcuSimMkII.Channel.I2C)
+        ' Extended addressing takes a ten-bit address.
+        Assert.Equal(0, CInt(modEcuSimMkII.I2CConfig(200000, 1, &H2A5, 0)))
         Assert.Equal(0, CInt(modI2CLINCommands.I2CSetMotorParam(&H60, 5, 3, 9, 2, 0, 1, 4, 0, 1, 2, 0)))
         Dim bytStatus As Byte() = modI2CLINCommands.I2CGetFullStatus1(&H60)
         Assert.Equal(0, CInt(bytStatus(0)))
