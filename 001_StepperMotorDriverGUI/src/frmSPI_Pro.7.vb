@@ -300,7 +300,7 @@ Partial Public Class frmSPI_Pro
 
         ' The last argument is True when the current text has unsaved changes.
         strLoadedScript = modControl.LoadTextbox(txtScript, "Load Script", "scp", "Script (*.scp)|*.scp", strLoadedScript, "Script File", _
-            CBool(IIf(lblLoadedScript.ForeColor = Color.Orange, True, False)))
+            lblLoadedScript.ForeColor = Color.Orange)
         ' An empty string means no file was loaded, and the label is left as it was.
         If strLoadedScript <> "" Then
             lblLoadedScript.Text = strLoadedScript
@@ -602,8 +602,7 @@ Partial Public Class frmSPI_Pro
     End Property
 
     Public Function AMIS305xx_SetMotorParamEx(ByVal bytRunCurrent As Byte, ByVal bytHoldCurrent As Byte, ByVal bytPWMF As Byte, ByVal bytPWMJ As Byte, ByVal bytEMC As Byte, ByVal bytVmin As Byte, ByVal bytVmax As Byte, ByVal bytAcc As Byte, ByVal bytStepMode As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetMotorParamEx
-        Dim bytResult As Byte = modCANCommands.SetMotorParamEx(bytRunCurrent, bytHoldCurrent, bytPWMF, bytPWMJ, bytEMC, bytVmin, bytVmax, bytAcc, bytStepMode)
-        Return bytResult
+        Return modCANCommands.SetMotorParamEx(bytRunCurrent, bytHoldCurrent, bytPWMF, bytPWMJ, bytEMC, bytVmin, bytVmax, bytAcc, bytStepMode)
     End Function
 
     Public ReadOnly Property AMIS305xx_GetMotorParamEx() As Byte() Implements Interfaces.IHost.AMIS305xx_GetMotorParamEx
@@ -625,13 +624,11 @@ Partial Public Class frmSPI_Pro
     End Property
 
     Public Function AMIS305xx_SetPosAbs(ByVal intTarPos As Integer) As Byte Implements Interfaces.IHost.AMIS305xx_SetPosAbs
-        Dim bytResult As Byte = modCANCommands.SetPosAbs(intTarPos)
-        Return bytResult
+        Return modCANCommands.SetPosAbs(intTarPos)
     End Function
 
     Public Function AMIS305xx_SetStallParam(ByVal bytAbsThr As Byte, ByVal bytDelThr As Byte, ByVal bytStallCount As Byte) As Byte Implements Interfaces.IHost.AMIS305xx_SetStallParam
-        Dim bytResult As Byte = modCANCommands.SetStallParam(bytAbsThr, bytDelThr, bytStallCount)
-        Return bytResult
+        Return modCANCommands.SetStallParam(bytAbsThr, bytDelThr, bytStallCount)
     End Function
 
     Public ReadOnly Property AMIS305xx_GetStallParam() As Byte() Implements Interfaces.IHost.AMIS305xx_GetStallParam
@@ -641,23 +638,19 @@ Partial Public Class frmSPI_Pro
     End Property
 
     Public Function AMIS305xx_SoftStop() As Byte Implements Interfaces.IHost.AMIS305xx_SoftStop
-        Dim bytResult As Byte = modCANCommands.SoftStop()
-        Return bytResult
+        Return modCANCommands.SoftStop()
     End Function
 
     Public Function AMIS305xx_HardStop() As Byte Implements Interfaces.IHost.AMIS305xx_HardStop
-        Dim bytResult As Byte = modCANCommands.HardStop()
-        Return bytResult
+        Return modCANCommands.HardStop()
     End Function
 
     Public Function AMIS305xx_ContinuousMotion() As Byte Implements Interfaces.IHost.AMIS305xx_ContinuousMotion
-        Dim bytResult As Byte = modCANCommands.ContinuousMotion()
-        Return bytResult
+        Return modCANCommands.ContinuousMotion()
     End Function
 
     Public Function AMIS305xx_ResetPosition() As Byte Implements Interfaces.IHost.AMIS305xx_ResetPosition
-        Dim bytResult As Byte = modCANCommands.ResetPosition()
-        Return bytResult
+        Return modCANCommands.ResetPosition()
     End Function
 
     Public Function EcuSimMkII_SelectChannel(ByVal bytChannel As Byte, ByVal bytChannelMode As Byte, ByVal bytListener As Byte) As Byte Implements Interfaces.IHost.EcuSimMkII_SelectChannel
