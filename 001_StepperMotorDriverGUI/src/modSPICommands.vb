@@ -142,7 +142,7 @@ Module modSPICommands
     ' Result for a Read that threw: status 255, the rest 0, full length.
     Private Function ErrorResult(ByVal intFieldCount As Integer) As Byte()
         Dim bytResult() As Byte = NewResult(intFieldCount)
-        bytResult(0) = 255
+        bytResult(0) = ERR_GENERAL
         Return bytResult
     End Function
 
@@ -188,7 +188,7 @@ Module modSPICommands
             Return WriteRegister(ADDR_WR, CByte(intData))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetWR_500 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -220,7 +220,7 @@ Module modSPICommands
             Return WriteRegister(ADDR_CR0, CByte(intData))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetCR0_500 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -255,7 +255,7 @@ Module modSPICommands
             Return WriteRegister(ADDR_CR1, CByte(intData))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetCR1_500 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -292,7 +292,7 @@ Module modSPICommands
             Return WriteRegister(ADDR_CR2, CByte(intData))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetCR2_500 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -328,7 +328,7 @@ Module modSPICommands
             Return WriteRegister(ADDR_CR3, CByte(intData))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetCR3_500 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -452,7 +452,7 @@ Module modSPICommands
             Return WriteOTP(CByte(intOTP0), CByte(intOTP1), CByte(intOTP2))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "LoadOTP_500 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -487,7 +487,7 @@ Module modSPICommands
             ' A one-element array is enough because only element 0 is returned. &HFF marks an
             ' out-of-range argument, and in that case no register is read or written.
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadWR_500()
             ' If the read fails, its own status is returned and nothing is written.
@@ -502,7 +502,7 @@ Module modSPICommands
 
         If bytWDT > 15 Then 'Check value WDT (if value is to high --> return error.
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadWR_500()
             ' Keeps the WDEN read at element 2 and replaces only the timeout, which is a 4-bit
@@ -518,7 +518,7 @@ Module modSPICommands
 
         If bytSteppingMode > 6 Then 'Check value stepping mode (max = 6)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR0_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR0_500(bytSteppingMode, bytResult(3))
@@ -531,7 +531,7 @@ Module modSPICommands
 
         If bytCurrent > 31 Then 'Check value current (max = 31)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR0_500
             ' Keeps the stepping mode read at element 2 and replaces only the 5-bit current, 0 to
@@ -547,7 +547,7 @@ Module modSPICommands
 
         If bytDirCtrl > 1 Then 'Check value (max = 1)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR1_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytDirCtrl, bytResult(3), bytResult(4), bytResult(5), bytResult(6))
@@ -560,7 +560,7 @@ Module modSPICommands
 
         If bytNXTP > 1 Then 'Check value (max = 1)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR1_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytNXTP, bytResult(4), bytResult(5), bytResult(6))
@@ -573,7 +573,7 @@ Module modSPICommands
 
         If bytPWMF > 1 Then 'Check value PWMF (max = 1)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR1_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytResult(3), bytPWMF, bytResult(5), bytResult(6))
@@ -586,7 +586,7 @@ Module modSPICommands
 
         If bytPWMJ > 1 Then 'Check value PWMJ (max = 1)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR1_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytResult(3), bytResult(4), bytPWMJ, bytResult(6))
@@ -599,7 +599,7 @@ Module modSPICommands
 
         If bytEMC > 3 Then 'Check value EMC (max = 3)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR1_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR1_500(bytResult(2), bytResult(3), bytResult(4), bytResult(5), bytEMC)
@@ -612,7 +612,7 @@ Module modSPICommands
 
         If bytMotEn > 1 Then 'Check value mot_en
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR2_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytMotEn, bytResult(3), bytResult(4), bytResult(5))
@@ -625,7 +625,7 @@ Module modSPICommands
 
         If bytSlp > 1 Then 'Check value slp
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR2_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytResult(2), bytSlp, bytResult(4), bytResult(5))
@@ -638,7 +638,7 @@ Module modSPICommands
 
         If bytSLAG > 1 Then 'Check value SLA gain
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR2_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytResult(2), bytResult(3), bytSLAG, bytResult(5))
@@ -651,7 +651,7 @@ Module modSPICommands
 
         If bytSLAT > 1 Then 'Check value SLA transparency
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR2_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR2_500(bytResult(2), bytResult(3), bytResult(4), bytSLAT)
@@ -664,7 +664,7 @@ Module modSPICommands
 
         If bytModeControl > 3 Then 'Check Mode Control DATA (max = 3)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR3_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytModeControl, bytResult(3), bytResult(4), bytResult(5))
@@ -677,7 +677,7 @@ Module modSPICommands
 
         If bytDonMaskComp > 3 Then 'Check Mask Compensation value (max = 3)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR3_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytResult(2), bytDonMaskComp, bytResult(4), bytResult(5))
@@ -690,7 +690,7 @@ Module modSPICommands
 
         If bytSwitchTimeTopBot > 1 Then 'Check Switch Time Top/Bottom value (max = 1)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR3_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytResult(2), bytResult(3), bytSwitchTimeTopBot, bytResult(5))
@@ -703,7 +703,7 @@ Module modSPICommands
 
         If bytCompBridgeActTime > 3 Then 'Check Comp Bridge Act Time value (max = 3)
             ReDim bytResult(0)
-            bytResult(0) = &HFF
+            bytResult(0) = ERR_GENERAL
         Else
             bytResult = modSPICommands.ReadCR3_500
             If bytResult(0) = 0 Then bytResult(0) = modSPICommands.SetCR3_500(bytResult(2), bytResult(3), bytResult(4), bytCompBridgeActTime)
@@ -736,7 +736,7 @@ Module modSPICommands
             Return WriteRegister(ADDR_CR0, CByte(intData))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetCR0_400 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -772,7 +772,7 @@ Module modSPICommands
             Return WriteRegister(ADDR_CR2, CByte(intData))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetCR2_400 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -894,7 +894,7 @@ Module modSPICommands
             Return WriteRegister(ADDR_CR1, CByte(intData))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetCR1_400 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -935,7 +935,7 @@ Module modSPICommands
             Return WriteRegister(ADDR_PWMCR, CByte(intData))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetPWMCR_400 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -980,7 +980,7 @@ Module modSPICommands
             Return WriteRegister(CByte(ADDR_PDRV0 + bytPDRV), CByte(intData))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "SetPDRV_400 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -1022,7 +1022,7 @@ Module modSPICommands
             Return WriteOTP(CByte(intOTP0), CByte(intOTP1), CByte(intOTP2))
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "LoadOTP_400 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
@@ -1035,7 +1035,7 @@ Module modSPICommands
             Return WriteRegister(ADDR_OTP_ZAP, OTP_ZAP)
         Catch ex As Exception
             ShowError(ex.Message, ex.Source, ex.StackTrace, "", "ZapOTP_400 Error")
-            Return 255
+            Return ERR_GENERAL
         End Try
     End Function
 
