@@ -710,7 +710,7 @@ Public Class frmWelcome
             Exit Function
         End If
 
-        bytError(0) = SelectChannel(&H3, &H0, &H0)
+        bytError(0) = SelectChannel(Channel.SPI, ChannelMode.MASTER, Listener.NONE)
         If bytError(0) <> 0 Then
             wbbWelcomeHelp.Navigate(My.Application.Info.DirectoryPath & "\Help\Welcome\Setup_Error.htm")
             ShowError(bytError(0), "EcuSim MkII Error!", True)
@@ -718,7 +718,7 @@ Public Class frmWelcome
             Exit Function
         End If
 
-        bytError(0) = SPIConfig(500, &H1, &H0, &H0)
+        bytError(0) = SPIConfig(500, WordLength.SPI_08, ClkPhase.First, ClkPolarity.Low)
         If bytError(0) <> 0 Then
             wbbWelcomeHelp.Navigate(My.Application.Info.DirectoryPath & "\Help\Welcome\Setup_Error.htm")
             ShowError(bytError(0), "EcuSim MkII Error!", True)
@@ -1023,7 +1023,7 @@ Public Class frmWelcome
             Exit Function
         End If
 
-        bytError(0) = SelectChannel(&H4, &H0, &H0)
+        bytError(0) = SelectChannel(Channel.CAN, ChannelMode.MASTER, Listener.NONE)
         If bytError(0) <> 0 Then
             wbbWelcomeHelp.Navigate(My.Application.Info.DirectoryPath & "\Help\Welcome\Setup_Error.htm")
             ShowError(bytError(0), "EcuSim MkII Error!", True)
@@ -1031,7 +1031,7 @@ Public Class frmWelcome
             Exit Function
         End If
 
-        bytError(0) = CANConfig(500, 1, 5, 2, 0, 0, &H3FF)
+        bytError(0) = CANConfig(500, 1, 5, 2, IDType.Standard, 0, &H3FF)
         If bytError(0) <> 0 Then
             wbbWelcomeHelp.Navigate(My.Application.Info.DirectoryPath & "\Help\Welcome\Setup_Error.htm")
             ShowError(bytError(0), "EcuSim MkII Error!", True)
