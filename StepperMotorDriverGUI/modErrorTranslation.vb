@@ -198,7 +198,7 @@ Module modErrorTranslation
         Dim objRegistryKey As Microsoft.Win32.RegistryKey
         Dim strProcessorInfo As String = Nothing
         Dim strDotNETFramework As String = Nothing
-        Dim strPolicy As String() = Nothing
+        Dim strKeyNames As String() = Nothing
         Dim strAdobeAcrobatReader As String = Nothing
         Dim strFlash As String = Nothing
 
@@ -213,9 +213,9 @@ Module modErrorTranslation
         'Get processor information
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Hardware\Description\System\CentralProcessor", False)
-            strPolicy = objRegistryKey.GetSubKeyNames
+            strKeyNames = objRegistryKey.GetSubKeyNames
             objRegistryKey.Close()
-            For intCount = 0 To strPolicy.Length - 1
+            For intCount = 0 To strKeyNames.Length - 1
                 objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Hardware\Description\System\CentralProcessor\" & intCount, False)
                 strProcessorInfo = strProcessorInfo & objRegistryKey.GetValue("ProcessorNameString") & ", "
                 objRegistryKey.Close()
@@ -231,10 +231,10 @@ Module modErrorTranslation
         'Get .NET Framework information
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\.NETFramework\Policy\Upgrades", False)
-            strPolicy = objRegistryKey.GetValueNames
+            strKeyNames = objRegistryKey.GetValueNames
             objRegistryKey.Close()
-            For intCount = 0 To UBound(strPolicy)
-                strDotNETFramework = strDotNETFramework & strPolicy(intCount) & ", "
+            For intCount = 0 To UBound(strKeyNames)
+                strDotNETFramework = strDotNETFramework & strKeyNames(intCount) & ", "
             Next
             ' Each section has its own Try, so one unreadable registry key only replaces that
             ' value with an error text and the report is still written.
@@ -246,10 +246,10 @@ Module modErrorTranslation
         'Get Adobe Acrobat Reader Version
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Adobe\Acrobat Reader", False)
-            strPolicy = objRegistryKey.GetSubKeyNames
+            strKeyNames = objRegistryKey.GetSubKeyNames
             objRegistryKey.Close()
-            For intCount = 0 To UBound(strPolicy)
-                strAdobeAcrobatReader = strAdobeAcrobatReader & strPolicy(intCount) & ", "
+            For intCount = 0 To UBound(strKeyNames)
+                strAdobeAcrobatReader = strAdobeAcrobatReader & strKeyNames(intCount) & ", "
             Next
             strAdobeAcrobatReader = Trim(Left(strAdobeAcrobatReader, strAdobeAcrobatReader.Length - 2))
         Catch objEx As Exception
@@ -342,11 +342,11 @@ Module modErrorTranslation
         'Get IAR version
         Try
             objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\IAR Systems\Installed Products", False)
-            strPolicy = objRegistryKey.GetSubKeyNames
+            strKeyNames = objRegistryKey.GetSubKeyNames
             objRegistryKey.Close()
             ' Each installed product is a subkey, and its ProductVersion value is listed in order.
-            For intCount = 0 To UBound(strPolicy)
-                objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\IAR Systems\Installed Products\" & strPolicy(intCount))
+            For intCount = 0 To UBound(strKeyNames)
+                objRegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\IAR Systems\Installed Products\" & strKeyNames(intCount))
                 strIARVersion = strIARVersion & objRegistryKey.GetValue("ProductVersion") & ", "
                 objRegistryKey.Close()
             Next
