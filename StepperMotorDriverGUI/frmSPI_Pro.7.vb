@@ -271,8 +271,7 @@ Partial Public Class frmSPI_Pro
         End If
 
         'Load file
-        LoadTextbox(txtScript, strFiles(0))
-        If mblnLoadFailed Then Exit Sub
+        If Not LoadTextbox(txtScript, strFiles(0)) Then Exit Sub
         ' Loading raised TextChanged and turned the label orange. Name and colour are set
         ' afterwards so the dropped file counts as saved.
         lblLoadedScript.Text = strFiles(0)

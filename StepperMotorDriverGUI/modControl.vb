@@ -24,9 +24,6 @@ Module modControl
   ''' </summary>
   Private PrintFont As Font
 
-  'Set by the file-reading LoadTextbox overloads when the file could not be loaded.
-  Public mblnLoadFailed As Boolean
-
   'Variable that keeps the program path variable.
   Private strUserDataFolder As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\EvlaNix\Stepper Motor Driver GUI\"
   ''' <summary>
@@ -184,8 +181,7 @@ Module modControl
         End If
         'Set strFileName to the file loaded
         strFileName = OpenFileDialog.FileName
-        LoadTextbox(Textbox1, Textbox2, strFileName)
-        If mblnLoadFailed Then Return ""
+        If Not LoadTextbox(Textbox1, Textbox2, strFileName) Then Return ""
         Return strFileName
       End If
     Catch ex As Exception
@@ -198,16 +194,16 @@ Module modControl
   ''' Reads a master file. Blank lines and lines starting with # are skipped everywhere, so blank
   ''' lines inside the sent text are not restored. The first other line must be exactly "SEND:";
   ''' otherwise an error message is shown and both boxes stay cleared. Lines after it go to
-  ''' Textbox1, and those after "RECEIVED:" to Textbox2, each followed by vbCrLf.
+  ''' Textbox1, and those after "RECEIVED:" to Textbox2, each followed by vbCrLf. Returns False
+  ''' when the file could not be loaded.
   ''' </summary>
-  Public Sub LoadTextbox(ByVal Textbox1 As TextBox, ByVal Textbox2 As TextBox, ByVal strFileName As String)
+  Public Function LoadTextbox(ByVal Textbox1 As TextBox, ByVal Textbox2 As TextBox, ByVal strFileName As String) As Boolean
     'Load the content of the loaded Sender into textbox.
     Dim line As String
     Dim FirstLineRead As Boolean = False
     Dim SendSection As Boolean = False
     Textbox1.Clear()
     Textbox2.Clear()
-    mblnLoadFailed = False
     Try
       'Read the content of the loaded file and copy it into the textboxes.
       Using myStreamReader As StreamReader = New StreamReader(strFileName)
@@ -220,8 +216,7 @@ Module modControl
             ' them unrecognised.
             If Not FirstLineRead And Not line = "SEND:" Then
               MessageBox.Show("First line that doesn't start with '#' should be ""SEND:""!" & vbCrLf & "Master file could not be read.", "Incorrect Master file.", MessageBoxButtons.OK, MessageBoxIcon.Error)
-              mblnLoadFailed = True
-              Exit Sub
+              Return False
             Else
               FirstLineRead = True
             End If
@@ -238,10 +233,11 @@ Module modControl
         Loop
       End Using
     Catch ex As Exception
-      mblnLoadFailed = True
       Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "LoadTextBox Error")
+      Return False
     End Try
-  End Sub
+    Return True
+  End Function
 
   ''' <summary>
   ''' Writes two # comment lines, then "SEND:", Textbox1, "RECEIVED:" and Textbox2. A failed folder
@@ -329,8 +325,7 @@ Module modControl
         End If
         'Set strFileName to the file loaded
         strFileName = OpenFileDialog.FileName
-        LoadTextbox(Textbox, strFileName)
-        If mblnLoadFailed Then Return ""
+        If Not LoadTextbox(Textbox, strFileName) Then Return ""
         Return strFileName
       End If
     Catch ex As Exception
@@ -341,13 +336,12 @@ Module modControl
 
   ''' <summary>
   ''' ReadToEnd keeps the file's line endings. The box is cleared first, so it stays empty if
-  ''' reading fails.
+  ''' reading fails, and False is returned.
   ''' </summary>
-  Public Sub LoadTextbox(ByVal Textbox As TextBox, ByVal strFileName As String)
+  Public Function LoadTextbox(ByVal Textbox As TextBox, ByVal strFileName As String) As Boolean
     'Load the content of the loaded Sender into textbox.
     Dim strTextboxContent As String
     Textbox.Clear()
-    mblnLoadFailed = False
     Try
       'Read the content of the loaded file and copy it into the textbox.
       Using myStreamReader As StreamReader = New StreamReader(strFileName)
@@ -355,10 +349,11 @@ Module modControl
       End Using
       Textbox.Text = strTextboxContent
     Catch ex As Exception
-      mblnLoadFailed = True
       Call ShowError(ex.Message, ex.Source, ex.StackTrace, "Check if .NET Framework 2.0 is installed. If so, report error to EvlaNix.", "LoadTextBox Error")
+      Return False
     End Try
-  End Sub
+    Return True
+  End Function
 
   ''' <summary>
   ''' Writes Textbox.Text followed by one line ending. A failed folder creation aborts and returns
@@ -830,8 +825,7 @@ Module modControl
                               ByVal strTextboxDescription As String, ByVal blnWarningMsg As Boolean) As String
     Dim strFileName As String = DroppedFile(e, strExtension, strTextboxDescription)
     If strFileName = "" OrElse Not ConfirmLoad(strTextboxDescription, blnWarningMsg) Then Return ""
-    LoadTextbox(Textbox1, Textbox2, strFileName)
-    If mblnLoadFailed Then Return ""
+    If Not LoadTextbox(Textbox1, Textbox2, strFileName) Then Return ""
     Return strFileName
   End Function
 
@@ -842,8 +836,7 @@ Module modControl
                               ByVal strTextboxDescription As String, ByVal blnWarningMsg As Boolean) As String
     Dim strFileName As String = DroppedFile(e, strExtension, strTextboxDescription)
     If strFileName = "" OrElse Not ConfirmLoad(strTextboxDescription, blnWarningMsg) Then Return ""
-    LoadTextbox(Textbox, strFileName)
-    If mblnLoadFailed Then Return ""
+    If Not LoadTextbox(Textbox, strFileName) Then Return ""
     Return strFileName
   End Function
 
