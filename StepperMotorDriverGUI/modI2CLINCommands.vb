@@ -256,7 +256,7 @@ Module modI2CLINCommands
 
     ''' <summary>
     ''' The I2C frame is 9 bytes: address, command and two &amp;HFF. The LIN frame is 10 bytes:
-    ''' &amp;H3C, &amp;H80, command, address, five data bytes and checksum. Bytes 4 to 8 are
+    ''' &amp;H3C, &amp;H80, command, &amp;H80 + address, five data bytes and checksum. Bytes 4 to 8 are
     ''' built the same way for both.
     ''' </summary>
     Public Function SetMotorParam(ByVal strInterface As String, ByVal bytAddress As Byte, ByVal bytIrun As Byte, ByVal bytIhold As Byte, ByVal bytVmax As Byte, ByVal bytVmin As Byte, ByVal intSecPos As Integer, ByVal bytShaft As Byte, ByVal bytAcc As Byte, ByVal bytPWMFreq As Byte, ByVal bytAccShape As Byte, ByVal bytStepMode As Byte, ByVal bytPWMJEn As Byte) As Byte
@@ -280,7 +280,7 @@ Module modI2CLINCommands
                 bytData(0) = &H3C
                 bytData(1) = &H80
                 bytData(2) = &H89
-                bytData(3) = bytAddress
+                bytData(3) = CByte(&H80 + bytAddress)
             Else
                 Return CByte(bytResult = &HFF)
             End If

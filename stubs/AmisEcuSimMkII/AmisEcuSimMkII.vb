@@ -9,7 +9,7 @@
 '   &H00  done
 '   &H01  not connected: EcuSim_Connect not called yet, or EcuSim_Disconnect called since
 '   &H02  frame not understood: unknown command, wrong length, no peer on the selected channel,
-'         or a LIN response asked for when no slave has one ready
+'         a LIN address byte without bit 7, or a LIN response asked for when no slave has one ready
 '   &H03  LIN frame with a wrong checksum
 '   &H04  EcuSim_Select_Channel with a channel number above 5
 '   FailCode (below) when it is nonzero.
@@ -489,7 +489,7 @@ Namespace AmisEcuSimMKIILib
             If dataIn(0) = &H3C Then ' master request frame
                 If dataIn.Length <> 10 OrElse dataIn(1) <> &H80 Then Return RET_BAD_FRAME
                 If dataIn(9) <> LinChecksum(dataIn) Then Return RET_BAD_CHECKSUM
-                ' Bit 7 of the address byte is left out: SetMotorParam sends the plain address.
+                If (dataIn(3) And &H80) = 0 Then Return RET_BAD_FRAME ' the address byte carries bit 7
                 Dim intAddress As Integer = dataIn(3) And &H7F
                 Dim s As Slave = GetSlave(mLINSlaves, intAddress)
                 Select Case dataIn(2)

@@ -11,6 +11,11 @@ Public Class I2CLINCommandTests
         ' Irun, Ihold, Vmax, Vmin, AccShape, StepMode, Shaft, Acc.
         Assert.Equal(New Byte() {5, 3, 9, 2, 1, 2, 1, 4}, bytStatus.Skip(2).Take(8).ToArray())
         Assert.Equal(0, CInt(modI2CLINCommands.I2CGetFullStatus1(&H61)(2)))
+        ' A send that fails is reported, not taken as done.
+        AmisEcuSimMKIILib.AmisEcuSimMkII.FailCode = 7
+        Dim bytResult As Byte = modI2CLINCommands.I2CSetMotorParam(&H60, 5, 3, 9, 2, 0, 1, 4, 0, 1, 2, 0)
+        AmisEcuSimMKIILib.AmisEcuSimMkII.FailCode = 0
+        Assert.Equal(7, CInt(bytResult))
     End Sub
 
     <Fact>
@@ -24,6 +29,13 @@ Public Class I2CLINCommandTests
         Assert.Equal(9, CInt(bytStatus(24)))
         Assert.Equal(0, CInt(modI2CLINCommands.LINAssignID(&H12, 7, 0, 8, 1, 9, 2, 10, 3)))
         Assert.Equal(0, CInt(modI2CLINCommands.LINResetPosition(&H12)))
+        ' Motor parameters reach the slave at the same address, and a failed send is reported.
+        Assert.Equal(0, CInt(modI2CLINCommands.LINSetMotorParam(&H12, 7, 1, 9, 2, 0, 1, 4, 0, 1, 2, 0)))
+        Assert.Equal(7, CInt(modI2CLINCommands.LINGetFullStatus1(&H12)(2)))
+        AmisEcuSimMKIILib.AmisEcuSimMkII.FailCode = 7
+        Dim bytResult As Byte = modI2CLINCommands.LINSetMotorParam(&H12, 7, 1, 9, 2, 0, 1, 4, 0, 1, 2, 0)
+        AmisEcuSimMKIILib.AmisEcuSimMkII.FailCode = 0
+        Assert.Equal(7, CInt(bytResult))
     End Sub
 
 End Class
